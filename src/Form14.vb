@@ -1,0 +1,62 @@
+Public Class Form14
+    ''' <summary>
+    ''' Row index kept across PrintPage calls so that each new page continues where the previous
+    ''' page stopped.
+    ''' </summary>
+    Dim i As Integer = 0
+
+    Private Sub Form14_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrintDocument1.Print()
+        Me.Visible = False
+    End Sub
+
+    Private Sub printDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim count As Integer
+        Dim linesPerPage As Double
+        Dim yPos As Double
+
+        Dim printFont As New Font("Arial", 8)
+        Dim hcell As DataGridViewHeaderCell
+        Dim column As DataGridViewColumn
+        Dim row As DataGridViewRow
+        Dim cell As DataGridViewCell
+        Dim txt As String
+        yPos = e.MarginBounds.Top
+        Dim yaxis As Double
+        yaxis = 0
+        linesPerPage = 0
+        count = 0
+        txt = ""
+        ' Example: a 900-unit margin height with 12.5-unit lines gives 72 lines per page.
+        linesPerPage = e.MarginBounds.Height / printFont.GetHeight(e.Graphics)
+        For Each column In Form9.DataGridView1.Columns
+            hcell = column.HeaderCell
+            txt += vbTab + hcell.FormattedValue.ToString()
+        Next column
+        yaxis = yPos + (count * printFont.GetHeight(e.Graphics))
+        e.Graphics.DrawString(txt, printFont, Brushes.Black, 10, yaxis)
+        ' Skips two lines so that a blank line separates the headings from the first row.
+        count += 2
+        While count < linesPerPage AndAlso i < Form9.DataGridView1.Rows.Count
+            row = Form9.DataGridView1.Rows(i)
+            txt = ""
+            For Each cell In row.Cells
+                If Not cell.Value Is Nothing Then
+                    txt += vbTab + cell.Value.ToString
+                End If
+            Next cell
+            yaxis = yPos + (count * printFont.GetHeight(e.Graphics))
+            e.Graphics.DrawString(txt, printFont, Brushes.Black, 10, yaxis)
+            count += 1
+            i = i + 1
+        End While
+        If Form9.DataGridView1.Rows.Count > i Then
+            e.HasMorePages = True
+
+        Else
+            e.HasMorePages = False
+            ' Reset so that the next print job starts again from the first row.
+            i = 0
+        End If
+    End Sub
+End Class
