@@ -494,23 +494,6 @@ L0:
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' File number 1 is used directly, so it must not be open elsewhere when this runs.
-        FileOpen(1, Ruta, OpenMode.Append)
-        ' The record is 29 tab-separated fields ending in a carriage return. Any reader of this
-        ' file depends on this exact field order.
-        NuevaBala = diametro & Chr(9) & diametromm & Chr(9) & NombreBala & Chr(9) & PesoGrains & Chr(9) & Format(PesoGramos, "###0.0") & Chr(9) & CB & Chr(9) & _
-        Vini & Chr(9) & Vel50 & Chr(9) & Vel100 & Chr(9) & Vel150 & Chr(9) & Vel200 & Chr(9) & Vel250 & Chr(9) & Vel300 & Chr(9) & AlturaVisor & Chr(9) & Altura50 & Chr(9) & _
-        Altura100 & Chr(9) & Altura150 & Chr(9) & Altura200 & Chr(9) & Altura250 & Chr(9) & Altura300 & Chr(9) & NumId & Chr(9) & Ene0 & Chr(9) & Ene50 & Chr(9) & Ene100 & Chr(9) & _
-        Ene150 & Chr(9) & Ene200 & Chr(9) & Ene250 & Chr(9) & Ene300 & Chr(9) & DS & Chr(13)
-        ' A record is only written when both diameters are non-zero, which includes the calibres
-        ' that truncate to 0 mm.
-        If diametro <> 0 And diametromm <> 0 Then
-            Print(1, NuevaBala)
-        End If
-        FileClose(1)
-        HScrollBar1.Show()
-        NuevaBala = ""
-
         With Form13
             .DataGridView1.AllowUserToAddRows = True
             ' With AllowUserToAddRows on, the grid keeps a blank new-row line at the end. The row
@@ -529,11 +512,14 @@ L0:
             Dim i As Integer
             NumId = 0
             ' The new id is one more than the largest id found in column 21 of rows 1 to UBound -
-            ' 1. With no rows scanned it becomes 1.
+            ' 1 and in the list of my cartridges. With no rows scanned it becomes 1.
             For i = 1 To UBound(DatosMetricos) - 1
                 If DatosMetricosDesmenuzados(i, 21) > NumId Then
                     NumId = DatosMetricosDesmenuzados(i, 21)
                 End If
+            Next
+            For Each Fila As DataGridViewRow In .DataGridView1.Rows
+                If Val(Fila.Cells(20).Value) > NumId Then NumId = Val(Fila.Cells(20).Value)
             Next
             NumId = NumId + 1
 
@@ -581,11 +567,28 @@ L0:
                     ' inches. Example: 150 gr at 0.308 in gives about 0.226.
                     DSG = MasaGrains.Text / (7000 * Calibre.Text ^ 2)
                     .DataGridView1.Rows(j - 1).Cells(28).Value = DSG
+                    ' The record is written only once it is complete, with the row's id, sight height,
+                    ' energies and sectional density.
+                    ' File number 1 is used directly, so it must not be open elsewhere when this runs.
+                    FileOpen(1, Ruta, OpenMode.Append)
+                    ' The record is 29 tab-separated fields ending in a carriage return. Any reader of this
+                    ' file depends on this exact field order.
+                    NuevaBala = diametro & Chr(9) & diametromm & Chr(9) & NombreBala & Chr(9) & PesoGrains & Chr(9) & Format(PesoGramos, "###0.0") & Chr(9) & CB & Chr(9) & _
+                    Vini & Chr(9) & Vel50 & Chr(9) & Vel100 & Chr(9) & Vel150 & Chr(9) & Vel200 & Chr(9) & Vel250 & Chr(9) & Vel300 & Chr(9) & AlturaVisor * (-100) & Chr(9) & Altura50 & Chr(9) & _
+                    Altura100 & Chr(9) & Altura150 & Chr(9) & Altura200 & Chr(9) & Altura250 & Chr(9) & Altura300 & Chr(9) & NumId & Chr(9) & TextBox1.Text & Chr(9) & TextBox2.Text & Chr(9) & TextBox3.Text & Chr(9) & _
+                    TextBox4.Text & Chr(9) & TextBox5.Text & Chr(9) & TextBox6.Text & Chr(9) & TextBox7.Text & Chr(9) & DSG & Chr(13)
+                    ' A record is only written when both diameters are non-zero, which includes the calibres
+                    ' that truncate to 0 mm.
+                    If diametro <> 0 And diametromm <> 0 Then
+                        Print(1, NuevaBala)
+                    End If
+                    FileClose(1)
+                    HScrollBar1.Show()
+                    NuevaBala = ""
 
                 Else
                     MsgBox("Faltan datos imprescindibles o pulse antes Calcular")
-                    ' Leaving here keeps the form open; the file append above has already been
-                    ' done by this point.
+                    ' Leaving here keeps the form open, with nothing written to the file.
                     Exit Sub
                 End If
             End If

@@ -21,6 +21,7 @@ Public Class Form11
         End If
         campo = ""
         Dim x As Long = 0
+        Dim Registro As String = linea
 
         ' After 21 calls, campo holds the 21st non-empty field and linea has lost everything up to
         ' it.
@@ -31,6 +32,15 @@ Public Class Form11
         ' Assigning a string to an Integer converts it, so a non-numeric 21st field throws an
         ' InvalidCastException here.
         Identificacion = campo
+
+        ' The boxes take the record's fields in Form10's order; the calibre in mm, the energies and
+        ' the sectional density have no box here.
+        linea = Registro
+        For Each Caja As TextBox In New TextBox() {Calibre, Nothing, Titulo, MasaGrains, Gramos, CBalistico, Velocidad0, Velocidad50, _
+            Velocidad100, Velocidad150, Velocidad200, Velocidad250, Velocidad300, AltVisor, Alt50, Alt100, Alt150, Alt200, Alt250, Alt300, Ident}
+            Sep_por_tab(linea)
+            If Caja IsNot Nothing Then Caja.Text = Sep_por_tabulador
+        Next
 
         ' CurDir is the process working directory, which depends on how the program was started,
         ' not on where the executable lives.
@@ -107,11 +117,14 @@ fin:
 
         MyPath = CurDir()
 
+        ' One record of the file at Ruta a row, each ended by Chr(13) as Form10 writes it; the
+        ' piece after the last Chr(13) is empty and is not a row.
+        Dim Registros() As String = Split(IO.File.ReadAllText(Ruta), Chr(13))
+        Primera_Fila = 0
+        num_Filas = UBound(Registros)
         NumUltCelda = "AC" & num_Filas
         j = 1
 
-        ' If num_Filas - 1 is below Primera_Fila, the body never runs and Valor1gr is never
-        ' computed.
         For x As Long = Primera_Fila To (num_Filas - 1)
 
             TextLine = ""
@@ -120,7 +133,29 @@ fin:
             ' or non-numeric text raises an error that jumps to fin. A zero caliber gives Infinity
             ' in Double arithmetic instead of an error.
             Valor1gr = CDbl(MasaGrains.Text) / (7000 * Calibre.Text ^ 2)
+
+            ' The 21st field is the index number; only the record that has this form's is replaced.
+            linea = Registros(x)
+            For i = 1 To 21
+                Sep_por_tab(linea)
+                campo = Sep_por_tabulador
+            Next
+            If campo = Ident.Text Then
+                TextLine = Calibre.Text & vbTab & Fix(Calibre.Text * 25.4) & vbTab & Titulo.Text & vbTab & MasaGrains.Text & vbTab & Gramos.Text & vbTab & CBalistico.Text
+                For Each Caja As TextBox In New TextBox() {Velocidad0, Velocidad50, Velocidad100, Velocidad150, Velocidad200, Velocidad250, Velocidad300, _
+                    AltVisor, Alt50, Alt100, Alt150, Alt200, Alt250, Alt300, Ident}
+                    TextLine = TextLine & vbTab & Caja.Text
+                Next
+                ' Energies in joules as Form10 computes them: grams times velocity squared over 2000.
+                For Each Caja As TextBox In New TextBox() {Velocidad0, Velocidad50, Velocidad100, Velocidad150, Velocidad200, Velocidad250, Velocidad300}
+                    TextLine = TextLine & vbTab & Fix(Gramos.Text * Caja.Text ^ 2 / 2000)
+                Next
+                Registros(x) = TextLine & vbTab & Valor1gr
+            End If
         Next
+        FileOpen(1, Ruta, OpenMode.Output)
+        Print(1, Join(Registros, Chr(13)))
+        FileClose(1)
 fin:
         If Err.Number <> 0 Then
             MsgBox(Err.Description)
@@ -460,11 +495,10 @@ fin:
     End Sub
 
     Private Sub Gramos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gramos.TextChanged
-        Dim valor As Integer
+        Dim valor As Double
         If Not IsNumeric(Gramos.Text) Then Exit Sub
-        valor = CInt(Gramos.Text)
-        ' The value is rounded to an Integer before formatting, so 9.7 is shown as 10.0 with the
-        ' current culture's decimal separator.
+        valor = CDbl(Gramos.Text)
+        ' The value keeps one decimal, with the current culture's decimal separator.
         Gramos.Text = Format(valor, "###0.0")
 
     End Sub

@@ -33,6 +33,7 @@ Partial Public Class Form2
 
         printButton.Location = position
         printButton.Size = size
+        printButton.Text = "IMPRESORA"
         Me.Controls.Add(printButton)
 
         Borrar = False

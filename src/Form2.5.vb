@@ -51,6 +51,68 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
+    ''' Clears one lead drawing to the white of its box.
+    ''' </summary>
+    Private Sub Limpia_PictureBox(ByVal grafico As Graphics, ByVal ancho As Integer, ByVal alto As Integer)
+        bMyBrush.Color = Color.White
+        grafico.FillRectangle(bMyBrush, 0, 0, ancho, alto)
+    End Sub
+
+    ''' <summary>
+    ''' Draws the aiming mark in each of the 35 boxes, moved ahead by the lead of its own Adelanto
+    ''' box: row r is the animal speed (5, 10, 15, 20, 36) and column c the distance (0 to 300).
+    ''' </summary>
+    Public Sub Dibujo_Adelanto()
+        LimpiarJabalies()
+
+        Disparo(PictureBox_1_1.CreateGraphics(), Val(Adelanto5_0.Text))
+        Disparo(PictureBox_1_2.CreateGraphics(), Val(Adelanto5_50.Text))
+        Disparo(PictureBox_1_3.CreateGraphics(), Val(Adelanto5_100.Text))
+        Disparo(PictureBox_1_4.CreateGraphics(), Val(Adelanto5_150.Text))
+        Disparo(PictureBox_1_5.CreateGraphics(), Val(Adelanto5_200.Text))
+        Disparo(PictureBox_1_6.CreateGraphics(), Val(Adelanto5_250.Text))
+        Disparo(PictureBox_1_7.CreateGraphics(), Val(Adelanto5_300.Text))
+
+        Disparo(PictureBox_2_1.CreateGraphics(), Val(Adelanto10_0.Text))
+        Disparo(PictureBox_2_2.CreateGraphics(), Val(Adelanto10_50.Text))
+        Disparo(PictureBox_2_3.CreateGraphics(), Val(Adelanto10_100.Text))
+        Disparo(PictureBox_2_4.CreateGraphics(), Val(Adelanto10_150.Text))
+        Disparo(PictureBox_2_5.CreateGraphics(), Val(Adelanto10_200.Text))
+        Disparo(PictureBox_2_6.CreateGraphics(), Val(Adelanto10_250.Text))
+        Disparo(PictureBox_2_7.CreateGraphics(), Val(Adelanto10_300.Text))
+
+        Disparo(PictureBox_3_1.CreateGraphics(), Val(Adelanto15_0.Text))
+        Disparo(PictureBox_3_2.CreateGraphics(), Val(Adelanto15_50.Text))
+        Disparo(PictureBox_3_3.CreateGraphics(), Val(Adelanto15_100.Text))
+        Disparo(PictureBox_3_4.CreateGraphics(), Val(Adelanto15_150.Text))
+        Disparo(PictureBox_3_5.CreateGraphics(), Val(Adelanto15_200.Text))
+        Disparo(PictureBox_3_6.CreateGraphics(), Val(Adelanto15_250.Text))
+        Disparo(PictureBox_3_7.CreateGraphics(), Val(Adelanto15_300.Text))
+
+        Disparo(PictureBox_4_1.CreateGraphics(), Val(Adelanto20_0.Text))
+        Disparo(PictureBox_4_2.CreateGraphics(), Val(Adelanto20_50.Text))
+        Disparo(PictureBox_4_3.CreateGraphics(), Val(Adelanto20_100.Text))
+        Disparo(PictureBox_4_4.CreateGraphics(), Val(Adelanto20_150.Text))
+        Disparo(PictureBox_4_5.CreateGraphics(), Val(Adelanto20_200.Text))
+        Disparo(PictureBox_4_6.CreateGraphics(), Val(Adelanto20_250.Text))
+        Disparo(PictureBox_4_7.CreateGraphics(), Val(Adelanto20_300.Text))
+
+        Disparo(PictureBox_5_1.CreateGraphics(), Val(Adelanto36_0.Text))
+        Disparo(PictureBox_5_2.CreateGraphics(), Val(Adelanto36_50.Text))
+        Disparo(PictureBox_5_3.CreateGraphics(), Val(Adelanto36_100.Text))
+        Disparo(PictureBox_5_4.CreateGraphics(), Val(Adelanto36_150.Text))
+        Disparo(PictureBox_5_5.CreateGraphics(), Val(Adelanto36_200.Text))
+        Disparo(PictureBox_5_6.CreateGraphics(), Val(Adelanto36_250.Text))
+        Disparo(PictureBox_5_7.CreateGraphics(), Val(Adelanto36_300.Text))
+    End Sub
+
+    Private Sub HScrollBar3_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar3.Scroll
+        HScrollBar3.Value = e.NewValue
+        CalculoAdelanto()
+        Dibujo_Adelanto()
+    End Sub
+
+    ''' <summary>
     ''' Any exception from ReleaseComObject, such as for an object that is not a COM object, is
     ''' swallowed, and GC.Collect runs on every call.
     ''' </summary>

@@ -336,6 +336,14 @@ Partial Public Class Form2
         FormRetroceso.Show()
     End Sub
 
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Form10.Show()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        CajonSastre.Show()
+    End Sub
+
     Private Sub IndiceGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndiceGrid.Click
 
     End Sub

@@ -162,6 +162,6 @@ Partial Public Class Form2
     ''' Declared without bounds, so the array is Nothing until it is assigned or sized with ReDim.
     ''' Indexing it before that throws NullReferenceException.
     ''' </summary>
-    Public ListaBalas() As Registro
+    Public ListaBalas() As Form10.Registro
     Public TotalReg As Integer
 End Class

@@ -30,6 +30,18 @@ Public Class Form6
     End Sub
 
 
+    ''' <summary>
+    ''' Load handler: creates the grid in the room left of the buttons and the help text, then fills it.
+    ''' </summary>
+    Private Sub InitializeDataGridView(ByVal sender As Object, ByVal e As EventArgs)
+        DataGridView1 = New RejillaCartuchos()
+        DataGridView1.Location = New Point(12, 12)
+        DataGridView1.Size = New Size(Label1.Left - 24, ClientSize.Height - 24)
+        Me.Controls.Add(DataGridView1)
+        AddColumns()
+        PopulateRows()
+    End Sub
+
     Private Sub AddColumns()
         ' Número de columnas y de filas.
         DataGridView1.ColumnCount = 29

@@ -19,6 +19,18 @@ Partial Public Class Form7
         Application.Run(New Form7)
     End Sub
 
+    ''' <summary>
+    ''' Load handler: creates the grid in the room left of the buttons, then fills it.
+    ''' </summary>
+    Private Sub InitializeDataGridView(ByVal sender As Object, ByVal e As EventArgs)
+        DataGridView1 = New RejillaCartuchos()
+        DataGridView1.Location = New Point(12, 12)
+        DataGridView1.Size = New Size(ListaCartuchos.Left - 24, ClientSize.Height - 24)
+        Me.Controls.Add(DataGridView1)
+        AddColumns()
+        PopulateRows()
+    End Sub
+
     Private Sub AddColumns()
 
         ' The column and row counts must be set before Columns(n) is used below, or the index is
@@ -156,8 +168,10 @@ Partial Public Class Form7
     ''' <summary>
     ''' The row header is the only selection trigger. Clicks on ordinary cells load nothing.
     ''' </summary>
-    Private Sub dataGridView1_RowHeaderMouseClick(ByVal sender As Object, _
+    Friend Sub dataGridView1_RowHeaderMouseClick(ByVal sender As Object, _
         ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.RowHeaderMouseClick
+        ' The row is read from the grid that was clicked: this list's, or Form13's for my cartridges.
+        Dim DataGridView1 As DataGridView = sender
 
         DataGridView1.SelectionMode = DataGridViewSelectionMode.RowHeaderSelect
         DataGridView1.Rows(e.RowIndex).Selected = True
@@ -208,9 +222,9 @@ Partial Public Class Form7
             My.Forms.Form2.Gramos.Text = DataGridView1.Rows(e.RowIndex).Cells(4).Value
             My.Forms.Form2.CBalistico.Text = DataGridView1.Rows(e.RowIndex).Cells(5).Value
 
-            ' Cañon is indexed from 1, like the table. A value of 0 leaves LCañon with whatever it
-            ' showed before.
-            If Cañon(DataGridView1.Rows(e.RowIndex).Index + 1) <> 0 Then
+            ' Cañon is indexed from 1, like the catalogue table, so my cartridges have none. A value
+            ' of 0 leaves LCañon with whatever it showed before.
+            If sender Is Me.DataGridView1 AndAlso Cañon(DataGridView1.Rows(e.RowIndex).Index + 1) <> 0 Then
                 My.Forms.Form2.LCañon.Text = Cañon(DataGridView1.Rows(e.RowIndex).Index + 1)
             End If
 

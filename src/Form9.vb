@@ -29,6 +29,18 @@ Public Class Form9
         Application.Run(New Form7)
     End Sub
 
+    ''' <summary>
+    ''' Load handler: creates the grid in the room left of the buttons, then fills it.
+    ''' </summary>
+    Private Sub InitializeDataGridView(ByVal sender As Object, ByVal e As EventArgs)
+        DataGridView1 = New RejillaCartuchos()
+        DataGridView1.Location = New Point(12, 12)
+        DataGridView1.Size = New Size(ListaCartuchos.Left - 24, ClientSize.Height - 24)
+        Me.Controls.Add(DataGridView1)
+        AddColumns()
+        PopulateRows()
+    End Sub
+
     Private Sub AddColumns()
         ' The 29 columns map one-to-one onto catalogue cells 0 to 28 in Filtrar and onto the cell
         ' indexes read on row click. Changing the count means changing all three.
