@@ -445,6 +445,16 @@ Partial Public Class Form2
     ''' <summary>
     ''' Every velocity box applies the same rule: Velocidad50 is locked while VelCalculadora is set.
     ''' </summary>
+    Private Sub Velocidad300_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Velocidad300.TextChanged
+
+        If VelCalculadora Then
+            Velocidad50.Enabled = False
+        Else
+            Velocidad50.Enabled = True
+        End If
+
+    End Sub
+
     Private Sub Velocidad250_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Velocidad250.TextChanged
 
         If VelCalculadora Then
@@ -492,6 +502,38 @@ Partial Public Class Form2
             Velocidad50.Enabled = True
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The weight in grains gives PesoGrains, whose bands CalculoVelocidades reads, and the grams.
+    ''' </summary>
+    Private Sub MasaGrains_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MasaGrains.TextChanged
+
+        ' A number that does not convert jumps to L0 with a type mismatch (error 13). The box
+        ' emptied by LimpiarValores is not an error.
+        On Error GoTo L0
+        If MasaGrains.Text <> "" Then
+            PesoGrains = MasaGrains.Text
+            ' 150 gr gives 9.72 g, shown as "9,7".
+            PesoGramos = PesoGrains / 15.432358
+            Gramos.Text = Format(PesoGramos, "###0.0")
+        End If
+L0:
+        If Err.Number = 13 Then
+            MsgBox(Err.Description)
+        End If
+    End Sub
+
+    Private Sub AltVisor_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AltVisor.TextChanged
+
+        On Error GoTo L0
+        If AltVisor.Text <> "" Then
+            AlturaVisor = AltVisor.Text
+        End If
+L0:
+        If Err.Number = 13 Then
+            MsgBox(Err.Description)
+        End If
     End Sub
 
     Private Sub CBalistico_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBalistico.TextChanged

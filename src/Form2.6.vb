@@ -77,6 +77,7 @@ Partial Public Class Form2
         ' CheckedChanged also fires when the button is unchecked. This check makes sure data is
         ' loaded and windows are opened only when it becomes checked.
         If RadioButtonComerciales.Checked = True Then
+            RadioButtonInglesas.Checked = False
             Label51.Visible = False
             ' Load the metric data before showing Form7 and Wiki, so they open with it already in
             ' place.
@@ -156,6 +157,7 @@ Partial Public Class Form2
         ' guarded block above.
         If RadioButtonMisCartuchos.Checked = True Then
 
+            RadioButtonInglesas.Checked = False
             Form13.Show()
 
         End If
@@ -319,10 +321,11 @@ Partial Public Class Form2
             Call CargarMatricesInglesas()
             Form6.Show()
             Wiki.Show()
-            ' Unchecking the commercial button raises its CheckedChanged. Its load branch is
-            ' skipped because Checked is False, and its relabel branch runs only if focus is in
+            ' Unchecking the metric buttons raises their CheckedChanged. Their load branches are
+            ' skipped because Checked is False, and their relabel branches run only if focus is in
             ' GroupBox2.
             RadioButtonComerciales.Checked = False
+            RadioButtonMisCartuchos.Checked = False
             ' Clearing comes last, after the data has been loaded and the windows opened, so no
             ' result from the previous unit system stays on screen.
             Call LimpiarValores()
@@ -334,6 +337,15 @@ Partial Public Class Form2
         ' Show opens the recoil window without blocking, so this window stays usable while it is
         ' open.
         FormRetroceso.Show()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The calculator is the main window, so closing it ends the program.
+        Me.Close()
+    End Sub
+
+    Private Sub Wiki_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Wiki.Click
+        Form4.Show()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

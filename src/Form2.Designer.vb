@@ -303,9 +303,9 @@ Partial Class Form2
         Me.Label65 = New System.Windows.Forms.Label()
         Me.Label66 = New System.Windows.Forms.Label()
         Me.Label67 = New System.Windows.Forms.Label()
-        Me.RadioButtonInglesas = New System.Windows.Forms.RadioButton()
-        Me.RadioButtonComerciales = New System.Windows.Forms.RadioButton()
-        Me.RadioButtonMisCartuchos = New System.Windows.Forms.RadioButton()
+        Me.RadioButtonInglesas = New SyveDex.BotonDeSistema()
+        Me.RadioButtonComerciales = New SyveDex.BotonDeSistema()
+        Me.RadioButtonMisCartuchos = New SyveDex.BotonDeSistema()
         Me.Label45 = New System.Windows.Forms.Label()
         Me.Alt25 = New System.Windows.Forms.TextBox()
         Me.GroupBox1.SuspendLayout()
@@ -335,6 +335,7 @@ Partial Class Form2
         Me.GroupBox2.Location = New System.Drawing.Point(8, 4)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(230, 64)
+        Me.GroupBox2.TabIndex = 300
         Me.GroupBox2.Text = "SISTÉMA MÉTRICO"
         '
         'GroupBox3
@@ -343,6 +344,7 @@ Partial Class Form2
         Me.GroupBox3.Location = New System.Drawing.Point(246, 4)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(260, 64)
+        Me.GroupBox3.TabIndex = 301
         Me.GroupBox3.Text = "SISTÉMA INGLÉS"
         '
         'Label51
@@ -1103,6 +1105,7 @@ Partial Class Form2
         Me.GroupBox1.Location = New System.Drawing.Point(8, 390)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(620, 64)
+        Me.GroupBox1.TabIndex = 302
         Me.GroupBox1.Text = ""
         '
         'HScrollBar2
@@ -1113,6 +1116,7 @@ Partial Class Form2
         Me.HScrollBar2.SmallChange = 60
         Me.HScrollBar2.Name = "HScrollBar2"
         Me.HScrollBar2.Size = New System.Drawing.Size(440, 17)
+        Me.HScrollBar2.TabIndex = 0
         '
         'GradosTerreno
         '
@@ -1415,7 +1419,7 @@ Partial Class Form2
         Me.Label35.AutoSize = True
         Me.Label35.Location = New System.Drawing.Point(912, 465)
         Me.Label35.Name = "Label35"
-        Me.Label35.Text = "grados"
+        Me.Label35.Text = "°"
         '
         'GrLaterales
         '
@@ -1458,7 +1462,7 @@ Partial Class Form2
         Me.Label41.AutoSize = True
         Me.Label41.Location = New System.Drawing.Point(800, 79)
         Me.Label41.Name = "Label41"
-        Me.Label41.Text = "Índice:"
+        Me.Label41.Text = "Nº"
         '
         'Label46
         '

@@ -35,6 +35,7 @@ Public Class Form6
     ''' </summary>
     Private Sub InitializeDataGridView(ByVal sender As Object, ByVal e As EventArgs)
         DataGridView1 = New RejillaCartuchos()
+        DataGridView1.AllowUserToAddRows = False
         DataGridView1.Location = New Point(12, 12)
         DataGridView1.Size = New Size(Label1.Left - 24, ClientSize.Height - 24)
         Me.Controls.Add(DataGridView1)

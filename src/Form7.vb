@@ -24,6 +24,7 @@ Partial Public Class Form7
     ''' </summary>
     Private Sub InitializeDataGridView(ByVal sender As Object, ByVal e As EventArgs)
         DataGridView1 = New RejillaCartuchos()
+        DataGridView1.AllowUserToAddRows = False
         DataGridView1.Location = New Point(12, 12)
         DataGridView1.Size = New Size(ListaCartuchos.Left - 24, ClientSize.Height - 24)
         Me.Controls.Add(DataGridView1)

@@ -34,11 +34,13 @@ Public Class Form9
     ''' </summary>
     Private Sub InitializeDataGridView(ByVal sender As Object, ByVal e As EventArgs)
         DataGridView1 = New RejillaCartuchos()
+        DataGridView1.AllowUserToAddRows = False
         DataGridView1.Location = New Point(12, 12)
         DataGridView1.Size = New Size(ListaCartuchos.Left - 24, ClientSize.Height - 24)
         Me.Controls.Add(DataGridView1)
         AddColumns()
-        PopulateRows()
+        ' With no name found there are no rows to number.
+        If DataGridView1.Rows.Count > 0 Then PopulateRows()
     End Sub
 
     Private Sub AddColumns()

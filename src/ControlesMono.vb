@@ -14,3 +14,17 @@ Public Class RejillaCartuchos
         End If
     End Sub
 End Class
+
+''' <summary>
+''' The calculator's unit-system buttons. Mono checks a radio button as soon as it is entered,
+''' before the focus is in it, so the calculator's handlers, which tell the user's choice by the
+''' focus in its group, would miss it; under Mono this button is checked by the click, after the
+''' focus, as on Windows.
+''' </summary>
+Public Class BotonDeSistema
+    Inherits RadioButton
+
+    Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+        If Type.GetType("Mono.Runtime") Is Nothing Then MyBase.OnEnter(e)
+    End Sub
+End Class
