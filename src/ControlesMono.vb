@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The grid of the cartridge lists. Mono's DataGridView selects a row when its header is clicked
-''' but raises no RowHeaderMouseClick, the event by which the lists send a cartridge to the
-''' calculator; under Mono this grid raises it from the click itself.
+''' but neither makes it the current row (which Form4 reads) nor raises RowHeaderMouseClick, the
+''' event by which the lists send a cartridge to the calculator; under Mono this grid does both.
 ''' </summary>
 Public Class RejillaCartuchos
     Inherits DataGridView
@@ -10,6 +10,7 @@ Public Class RejillaCartuchos
         MyBase.OnMouseClick(e)
         Dim Sitio As HitTestInfo = HitTest(e.X, e.Y)
         If Sitio.Type = DataGridViewHitTestType.RowHeader AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+            CurrentCell = Rows(Sitio.RowIndex).Cells(If(CurrentCell Is Nothing, 0, CurrentCell.ColumnIndex))
             OnRowHeaderMouseClick(New DataGridViewCellMouseEventArgs(-1, Sitio.RowIndex, e.X, e.Y, e))
         End If
     End Sub

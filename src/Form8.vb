@@ -49,7 +49,19 @@ Public Class Form8
         Dim HScrollBar As New HScrollBar()
     End Sub
 
+    ''' <summary>
+    ''' The first cartridge kept by Form2.COMPARAR1 (the P fields) fills GroupBox1, the second (the S
+    ''' fields) GroupBox2.
+    ''' </summary>
     Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TITULO1.Text = PT : CALIBRE.Text = PC : PESO1.Text = PM : CAÑON1.Text = PLC : Coefic.Text = PCB : Densidad1.Text = PDS
+        Vel_0.Text = PV0 : Vel_50.Text = PV50 : Vel_100.Text = PV100 : Vel_150.Text = PV150 : Vel_200.Text = PV200 : Vel_250.Text = PV250 : Vel_300.Text = PV300
+        Energia_0.Text = PE0 : Energia_50.Text = PE50 : Energia_100.Text = PE100 : Energia_150.Text = PE150 : Energia_200.Text = PE200 : Energia_250.Text = PE250 : Energia_300.Text = PE300
+        Tray_0.Text = PT0 : Tray_50.Text = PT50 : Tray_100.Text = PT100 : Tray_150.Text = PT150 : Tray_200.Text = PT200 : Tray_250.Text = PT250 : Tray_300.Text = PT300
+        TITULO2.Text = ST : CALIBRE2.Text = SC : PESO2.Text = SM : CAÑON2.Text = SLC : Coeficiente.Text = SCB : Densidad2.Text = SDS
+        Velo_0.Text = SV0 : Velo_50.Text = SV50 : Velo_100.Text = SV100 : Velo_150.Text = SV150 : Velo_200.Text = SV200 : Velo_250.Text = SV250 : Velo_300.Text = SV300
+        Ener_0.Text = SE0 : Ener_50.Text = SE50 : Ener_100.Text = SE100 : Ener_150.Text = SE150 : Ener_200.Text = SE200 : Ener_250.Text = SE250 : Ener_300.Text = SE300
+        Traye_0.Text = ST0 : Traye_50.Text = ST50 : Traye_100.Text = ST100 : Traye_150.Text = ST150 : Traye_200.Text = ST200 : Traye_250.Text = ST250 : Traye_300.Text = ST300
     End Sub
 
     Private Sub GraficoTrayectoria1(ByVal grafico As System.Drawing.Graphics, ByVal ancho As Integer, ByVal alto As Integer)

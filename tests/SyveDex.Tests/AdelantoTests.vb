@@ -12,13 +12,10 @@ Public Class AdelantoTests
     ''' Left edge of the red aiming mark as it stands on the screen, or -1 with no mark.
     ''' </summary>
     Private Shared Function Marca(ByVal Dibujo As PictureBox) As Integer
-        Using Foto As New Bitmap(Dibujo.Width, Dibujo.Height)
-            Using g As Graphics = Graphics.FromImage(Foto)
-                g.CopyFromScreen(Dibujo.PointToScreen(Point.Empty), Point.Empty, Dibujo.Size)
-            End Using
-            For x As Integer = 0 To Foto.Width - 1
-                For y As Integer = 0 To Foto.Height - 1
-                    Dim c As Color = Foto.GetPixel(x, y)
+        Using Imagen As Bitmap = Gui.Foto(Dibujo)
+            For x As Integer = 0 To Imagen.Width - 1
+                For y As Integer = 0 To Imagen.Height - 1
+                    Dim c As Color = Imagen.GetPixel(x, y)
                     If c.R > 200 AndAlso c.G < 80 AndAlso c.B < 80 Then Return x
                 Next
             Next

@@ -23,4 +23,68 @@ Public Class CalculadoraTests
                     Assert.Equal(New Point((Pantalla.Width - Calc.Width) \ 2, (Pantalla.Height - Calc.Height) \ 2), Calc.Location)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SalirTerminaElPrograma()
+        Gui.Run(Sub()
+                    Dim Calc As Form2 = Gui.Calculadora()
+                    Calc.Button1.PerformClick()
+                    ' The calculator is the main window: closing it ends the program.
+                    Assert.True(Calc.IsDisposed)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WikiBuscaLaPaginaDelCartuchoElegido()
+        Gui.Run(Sub()
+                    Dim Calc As Form2 = Gui.Calculadora()
+                    Gui.Elegir(Calc.RadioButtonComerciales)
+                    Gui.ClicCabecera(Global.SyveDex.My.MyProject.Forms.Form7.DataGridView1, 4)
+                    Calc.Wiki.PerformClick()
+                    Dim Pagina As Form4 = Global.SyveDex.My.MyProject.Forms.Form4
+                    Assert.True(Pagina.Visible)
+                    Assert.Equal("http://en.wikipedia.org/wiki/.308_Winchester", GetType(Form4).GetField("Ruta", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Pagina))
+
+                    Pagina.Volver.PerformClick()
+                    Global.SyveDex.My.MyProject.Forms.Form7.SALIR.PerformClick()
+                    Calc.Wiki.PerformClick()
+                    Assert.Equal("Seleccione un cartucho ", Gui.Avisos.Single())
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PesoAlturaDelVisorYVelocidad300SiguenASusGemelos()
+        Gui.Run(Sub()
+                    Dim Calc As Form2 = Gui.Calculadora()
+                    Calc.MasaGrains.Text = "150"
+                    Assert.Equal("9,7", Calc.Gramos.Text)
+                    ' Under 20 grains CalculoVelocidades takes the light-bullet losses.
+                    Calc.MasaGrains.Text = "15"
+                    Calc.CBalistico.Text = "0,2"
+                    Calc.Velocidad0.Text = "1000"
+                    Assert.Equal({"910", "634"}, {Calc.Velocidad50.Text, Calc.Velocidad300.Text})
+                    Calc.AltVisor.Text = "4,5"
+                    Assert.Equal(4.5, Module1.AlturaVisor)
+                    Calc.MasaGrains.Text = "ciento"
+                    Assert.Single(Gui.Avisos)
+                    Calc.VelCalculadora = True
+                    Calc.Velocidad300.Text = "600"
+                    Assert.False(Calc.Velocidad50.Enabled)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AyudaAbreLaAyudaEnPdf()
+        Gui.Run(Sub()
+                    Dim Calc As Form2 = Gui.Calculadora()
+                    Calc.Button5.PerformClick()
+                    Assert.True(Global.SyveDex.My.MyProject.Forms.Form1.Visible)
+                    Dim Pdf As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location), "ayuda.pdf")
+                    Dim Lector As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    Dim Texto As String = Lector.StandardOutput.ReadToEnd()
+                    For Each Ventana In {"AYUDA", "Cartuchos comerciales", "Mis cartuchos", "CALCULADORAS TRADICIONALES", "TABLA DEL VISOR", "RETROCESO", "Utilidades", "COMPARACIÓN", "FILTRO"}
+                        Assert.Contains(Ventana, Texto)
+                    Next
+                End Sub)
+    End Sub
 End Class

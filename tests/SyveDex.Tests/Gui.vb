@@ -131,6 +131,17 @@ Public Module Gui
     End Sub
 
     ''' <summary>
+    ''' What a control shows on the screen, drawings made with CreateGraphics included.
+    ''' </summary>
+    Public Function Foto(ByVal Control As Control) As Bitmap
+        Dim Imagen As New Bitmap(Control.Width, Control.Height)
+        Using g As Graphics = Graphics.FromImage(Imagen)
+            g.CopyFromScreen(Control.PointToScreen(Point.Empty), Point.Empty, Control.Size)
+        End Using
+        Return Imagen
+    End Function
+
+    ''' <summary>
     ''' Moves a scroll bar as its thumb does, raising Scroll with the new value.
     ''' </summary>
     Public Sub Mover(ByVal Barra As ScrollBar, ByVal Valor As Integer)
