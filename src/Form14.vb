@@ -7,7 +7,8 @@ Public Class Form14
 
     Private Sub Form14_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrintDocument1.Print()
-        Me.Visible = False
+        ' Closed rather than hidden, so the next Show loads it again and prints again.
+        Me.Close()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -29,16 +30,18 @@ Public Class Form14
         txt = ""
         ' Example: a 900-unit margin height with 12.5-unit lines gives 72 lines per page.
         linesPerPage = e.MarginBounds.Height / printFont.GetHeight(e.Graphics)
-        For Each column In Form9.DataGridView1.Columns
+        ' The list printed is the one that showed this form (Form9 or Form6).
+        Dim Lista As DataGridView = Owner.Controls.OfType(Of DataGridView)().First()
+        For Each column In Lista.Columns
             hcell = column.HeaderCell
-            txt += vbTab + hcell.FormattedValue.ToString()
+            txt += vbTab + hcell.Value.ToString()
         Next column
         yaxis = yPos + (count * printFont.GetHeight(e.Graphics))
         e.Graphics.DrawString(txt, printFont, Brushes.Black, 10, yaxis)
         ' Skips two lines so that a blank line separates the headings from the first row.
         count += 2
-        While count < linesPerPage AndAlso i < Form9.DataGridView1.Rows.Count
-            row = Form9.DataGridView1.Rows(i)
+        While count < linesPerPage AndAlso i < Lista.Rows.Count
+            row = Lista.Rows(i)
             txt = ""
             For Each cell In row.Cells
                 If Not cell.Value Is Nothing Then
@@ -50,7 +53,7 @@ Public Class Form14
             count += 1
             i = i + 1
         End While
-        If Form9.DataGridView1.Rows.Count > i Then
+        If Lista.Rows.Count > i Then
             e.HasMorePages = True
 
         Else

@@ -403,9 +403,9 @@ Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' This opens the print view through Form14's default instance.
+    ''' This prints this list through Form14's default instance, which it owns.
     ''' </summary>
     Private Sub Impresora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Impresora.Click
-        Form14.Show()
+        Form14.Show(Me)
     End Sub
 End Class

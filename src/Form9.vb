@@ -452,7 +452,7 @@ Public Class Form9
     End Function
 
     Private Sub Imprimir_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Imprimir.Click
-        Form14.Show()
+        Form14.Show(Me)
     End Sub
 
     Private Sub SALIR_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SALIR.Click

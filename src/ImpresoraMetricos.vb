@@ -6,14 +6,14 @@ Public Class ImpresoraMetricos
     ''' </summary>
     Dim i As Integer = 0
     ''' <summary>
-    ''' Print raises PrintPage for every page before it returns, so the form is hidden only after
+    ''' Print raises PrintPage for every page before it returns, so the form is closed only after
     ''' printing has been sent.
     ''' </summary>
     Private Sub ImpresoraMetricos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Para que se haga un click automático del PrintDocument1 al cargar el formulario
         PrintDocument1.Print()
-        ' Oculta este formulario
-        Me.Visible = False
+        ' Cierra este formulario, para que el siguiente Show lo cargue e imprima de nuevo
+        Me.Close()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As Object, _
@@ -44,7 +44,7 @@ Public Class ImpresoraMetricos
             Dim cell As DataGridViewHeaderCell
             cell = headerCell.HeaderCell
 
-            tempStr = tempStr & vbTab & cell.FormattedValue.ToString
+            tempStr = tempStr & vbTab & cell.Value.ToString
         Next
 
         ' Imprimir los Encabezados de cada columna

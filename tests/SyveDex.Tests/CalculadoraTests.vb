@@ -80,8 +80,7 @@ Public Class CalculadoraTests
                     Calc.Button5.PerformClick()
                     Assert.True(Global.SyveDex.My.MyProject.Forms.Form1.Visible)
                     Dim Pdf As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location), "ayuda.pdf")
-                    Dim Lector As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Dim Texto As String = Lector.StandardOutput.ReadToEnd()
+                    Dim Texto As String = Gui.Poppler("pdftotext", """" & Pdf & """ -")
                     For Each Ventana In {"AYUDA", "Cartuchos comerciales", "Mis cartuchos", "CALCULADORAS TRADICIONALES", "TABLA DEL VISOR", "RETROCESO", "Utilidades", "COMPARACIÓN", "FILTRO"}
                         Assert.Contains(Ventana, Texto)
                     Next

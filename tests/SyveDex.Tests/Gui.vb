@@ -142,6 +142,38 @@ Public Module Gui
     End Function
 
     ''' <summary>
+    ''' Runs a print job and returns the PDF that the printer stand-in (CUPS with a cups-pdf queue as the
+    ''' default printer) makes of it in ~/PDF.
+    ''' </summary>
+    Public Function Impreso(ByVal Imprimir As Action) As String
+        Dim Carpeta As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
+        IO.Directory.CreateDirectory(Carpeta)
+        Dim Antes As New HashSet(Of String)(IO.Directory.GetFiles(Carpeta, "*.pdf"))
+        Imprimir()
+        Dim Fin As Date = Now.AddSeconds(60)
+        Do While Now < Fin
+            Esperar(1000)
+            For Each Pdf As String In IO.Directory.GetFiles(Carpeta, "*.pdf")
+                If Not Antes.Contains(Pdf) AndAlso New IO.FileInfo(Pdf).Length > 0 Then
+                    Esperar(1000)
+                    Return Pdf
+                End If
+            Next
+        Loop
+        Throw New TimeoutException("No PDF came from the printer")
+    End Function
+
+    ''' <summary>
+    ''' What a poppler tool (pdftotext, pdfimages) writes about a PDF.
+    ''' </summary>
+    Public Function Poppler(ByVal Herramienta As String, ByVal Argumentos As String) As String
+        Dim Proceso As Process = Process.Start(New ProcessStartInfo(Herramienta, Argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim Texto As String = Proceso.StandardOutput.ReadToEnd()
+        Proceso.WaitForExit()
+        Return Texto
+    End Function
+
+    ''' <summary>
     ''' Moves a scroll bar as its thumb does, raising Scroll with the new value.
     ''' </summary>
     Public Sub Mover(ByVal Barra As ScrollBar, ByVal Valor As Integer)
