@@ -4,6 +4,7 @@ Partial Public Class Form2
     Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
 
         PrimerCero.Clear()
+        SegundoCero.Clear()
         TablaVisor.Enabled = True
         PictureBox1.Show()
         Label23.Show()
@@ -41,7 +42,7 @@ Partial Public Class Form2
         PendienteTerreno = HScrollBar2.Value / 3600
         ' Slope as a whole percent, truncated toward zero. Example: 18000 on the bar is 5 degrees,
         ' tan = 0.0875, shown as 8.
-        TantoPorCiento.Text = Fix(Math.Tan((PendienteTerreno * 3.14159) / 180) * 100)
+        TantoPorCiento.Text = Fix(Math.Round(Math.Tan((PendienteTerreno * Math.PI) / 180) * 100, 6))
         GradosPendiente = Fix(PendienteTerreno)
         GradosTerreno.Text = GradosPendiente
         MinutosPendiente = Fix((PendienteTerreno - GradosPendiente) * 60)
@@ -297,7 +298,7 @@ Partial Public Class Form2
 
         '''''''''''''' TERRENO ''''''''''''''''''''''''''''''''''''''''''''''''''
         PendienteTerreno = HScrollBar2.Value / 3600
-        TantoPorCiento.Text = Fix(Math.Tan((PendienteTerreno * 3.14159) / 180) * 100)
+        TantoPorCiento.Text = Fix(Math.Round(Math.Tan((PendienteTerreno * Math.PI) / 180) * 100, 6))
         GradosPendiente = Fix(PendienteTerreno)
         GradosTerreno.Text = GradosPendiente
         MinutosPendiente = Fix((PendienteTerreno - GradosPendiente) * 60)
@@ -430,8 +431,8 @@ Partial Public Class Form2
 
         ' Grains to grams, using 15.432358 grains per gram. Example: 150 gr gives 9.72 g, shown as
         ' 9.7.
-        Masa = CDbl(MasaGrains.Text) / 15.432358
-        Gramos.Text = Format(Masa, "###0.0")
+        If MasaGrains.Text <> "" Then Masa = CDbl(MasaGrains.Text) / 15.432358
+        If MasaGrains.Text <> "" Then Gramos.Text = Format(Masa, "###0.0")
 
         CalculoVelocidades()
         CalculoEnergia()

@@ -467,19 +467,19 @@ Public Class VISOR
             NClick_usu.Text = Math.Abs(a_usu)
 
             If Form2.RadioButtonComerciales.Checked Or Form2.RadioButtonMisCartuchos.Checked Then
-                If UCase(Sentido.Text) = "A" Then
+                If UCase(Sentido.Text) = If(a_usu < 0, "H", "A") Then
                     Label26.Text = "CLICK EN SENTIDO HORARIO" : Label27.Text = ""
                 End If
-                If UCase(Sentido.Text) = "H" Then
+                If UCase(Sentido.Text) = If(a_usu < 0, "A", "H") Then
                     Label26.Text = "CLICK EN SENTIDO ANTIHORARIO " : Label27.Text = ""
                 End If
             End If
 
             If Form2.RadioButtonInglesas.Checked Then
-                If UCase(Sentido.Text) = "A" Then
+                If UCase(Sentido.Text) = If(a_usu < 0, "H", "A") Then
                     Label26.Text = "CLICK CLOCKWISE " : Label27.Text = ""
                 End If
-                If UCase(Sentido.Text) = "H" Then
+                If UCase(Sentido.Text) = If(a_usu < 0, "A", "H") Then
                     Label26.Text = "CLICK COUNTER CLOCKWISE" : Label27.Text = ""
                 End If
             End If
@@ -594,37 +594,37 @@ Public Class VISOR
                     NClick300.Text = Math.Abs(a300)
 
 
-                    If UCase(Sentido.Text) = "H" And Math.Sign(a50) = -1 Then
+                    If UCase(Sentido.Text) = If(a50 < 0, "H", "A") Then
                         Label13.Text = "HORARIO"
                     Else
                         Label13.Text = "ANTIHORARIO"
                     End If
 
-                    If UCase(Sentido.Text) = "H" And Math.Sign(a100) = -1 Then
+                    If UCase(Sentido.Text) = If(a100 < 0, "H", "A") Then
                         Label14.Text = "HORARIO"
                     Else
                         Label14.Text = "ANTIHORARIO"
                     End If
 
-                    If UCase(Sentido.Text) = "H" And Math.Sign(a150) = -1 Then
+                    If UCase(Sentido.Text) = If(a150 < 0, "H", "A") Then
                         Label16.Text = "HORARIO"
                     Else
                         Label16.Text = "ANTIHORARIO"
                     End If
 
-                    If UCase(Sentido.Text) = "H" And Math.Sign(a200) = -1 Then
+                    If UCase(Sentido.Text) = If(a200 < 0, "H", "A") Then
                         Label18.Text = "HORARIO"
                     Else
                         Label18.Text = "ANTIHORARIO"
                     End If
 
-                    If UCase(Sentido.Text) = "H" And Math.Sign(a250) = -1 Then
+                    If UCase(Sentido.Text) = If(a250 < 0, "H", "A") Then
                         Label20.Text = "HORARIO"
                     Else
                         Label20.Text = "ANTIHORARIO"
                     End If
 
-                    If UCase(Sentido.Text) = "H" And Math.Sign(a300) = -1 Then
+                    If UCase(Sentido.Text) = If(a300 < 0, "H", "A") Then
                         Label22.Text = "HORARIO"
                     Else
                         Label22.Text = "ANTIHORARIO"

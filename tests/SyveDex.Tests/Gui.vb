@@ -182,4 +182,13 @@ Public Module Gui
         GetType(ScrollBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Barra, {ev})
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' Types a text into a box and presses Enter, raising KeyPress as the keyboard does.
+    ''' </summary>
+    Public Sub Intro(ByVal Caja As TextBox, ByVal Texto As String)
+        Caja.Text = Texto
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caja, {New KeyPressEventArgs(ChrW(13))})
+        Application.DoEvents()
+    End Sub
 End Module
