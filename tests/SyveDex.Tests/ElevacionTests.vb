@@ -5,10 +5,7 @@ Public Class ElevacionTests
     ''' Top row of the red trajectory in column x of the drawing as it stands on the screen, or -1.
     ''' </summary>
     Private Shared Function Rojo(ByVal Dibujo As PictureBox, ByVal x As Integer) As Integer
-        Using Foto As New Bitmap(Dibujo.Width, Dibujo.Height)
-            Using g As Graphics = Graphics.FromImage(Foto)
-                g.CopyFromScreen(Dibujo.PointToScreen(Point.Empty), Point.Empty, Dibujo.Size)
-            End Using
+        Using Foto As Bitmap = Gui.Foto(Dibujo)
             For y As Integer = 0 To Foto.Height - 1
                 Dim c As Color = Foto.GetPixel(x, y)
                 If c.R > 200 AndAlso c.G < 80 AndAlso c.B < 80 Then Return y

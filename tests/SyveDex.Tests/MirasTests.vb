@@ -12,10 +12,7 @@ Public Class MirasTests
                     ' 1 mm more of front sight over 42 cm of sight line is 100 m · 1 / 420 = 23,8 cm.
                     Miras.Calculo.PerformClick()
                     Assert.Equal("23,8 cm a 100 metros", Miras.Resultado.Text)
-                    Using Foto As New Bitmap(Miras.ClientSize.Width, Miras.ClientSize.Height)
-                        Using g As Graphics = Graphics.FromImage(Foto)
-                            g.CopyFromScreen(Miras.PointToScreen(Point.Empty), Point.Empty, Miras.ClientSize)
-                        End Using
+                    Using Foto As Bitmap = Gui.Foto(Miras)
                         ' The red bead and the two red lines carried to the P mark, inside a black frame.
                         For Each p In {New Point(155, 234), New Point(250, 234), New Point(250, 198)}
                             Assert.Equal(Color.Red.ToArgb(), Foto.GetPixel(p.X, p.Y).ToArgb())
