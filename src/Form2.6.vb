@@ -353,7 +353,7 @@ Partial Public Class Form2
     ''' Module1), then offers COMPARAR2 for the second.
     ''' </summary>
     Private Sub COMPARAR1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COMPARAR1.Click
-        PT = Titulo.Text : PC = Calibre.Text : PM = MasaGrains.Text : PLC = Val(LCañon.Text) : PAV = AltVisor.Text
+        PT = Trim(Titulo.Text) : PC = Calibre.Text : PM = MasaGrains.Text : PLC = Val(LCañon.Text) : PAV = AltVisor.Text
         PCB = CBalistico.Text : PDS = DS.Text
         PV0 = Velocidad0.Text : PV50 = Velocidad50.Text : PV100 = Velocidad100.Text : PV150 = Velocidad150.Text : PV200 = Velocidad200.Text : PV250 = Velocidad250.Text : PV300 = Velocidad300.Text
         PE0 = Energia0.Text : PE50 = Energia50.Text : PE100 = Energia100.Text : PE150 = Energia150.Text : PE200 = Energia200.Text : PE250 = Energia250.Text : PE300 = Energia300.Text
@@ -371,7 +371,7 @@ Partial Public Class Form2
     ''' Form8.
     ''' </summary>
     Private Sub COMPARAR2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COMPARAR2.Click
-        ST = Titulo.Text : SC = Calibre.Text : SM = MasaGrains.Text : SLC = Val(LCañon.Text) : SAV = AltVisor.Text
+        ST = Trim(Titulo.Text) : SC = Calibre.Text : SM = MasaGrains.Text : SLC = Val(LCañon.Text) : SAV = AltVisor.Text
         SCB = CBalistico.Text : SDS = DS.Text
         SV0 = Velocidad0.Text : SV50 = Velocidad50.Text : SV100 = Velocidad100.Text : SV150 = Velocidad150.Text : SV200 = Velocidad200.Text : SV250 = Velocidad250.Text : SV300 = Velocidad300.Text
         SE0 = Energia0.Text : SE50 = Energia50.Text : SE100 = Energia100.Text : SE150 = Energia150.Text : SE200 = Energia200.Text : SE250 = Energia250.Text : SE300 = Energia300.Text
