@@ -141,13 +141,13 @@ fin:
                 campo = Sep_por_tabulador
             Next
             If campo = Ident.Text Then
+                Dim Velocidades() As TextBox = {Velocidad0, Velocidad50, Velocidad100, Velocidad150, Velocidad200, Velocidad250, Velocidad300}
                 TextLine = Calibre.Text & vbTab & Fix(Calibre.Text * 25.4) & vbTab & Titulo.Text & vbTab & MasaGrains.Text & vbTab & Gramos.Text & vbTab & CBalistico.Text
-                For Each Caja As TextBox In New TextBox() {Velocidad0, Velocidad50, Velocidad100, Velocidad150, Velocidad200, Velocidad250, Velocidad300, _
-                    AltVisor, Alt50, Alt100, Alt150, Alt200, Alt250, Alt300, Ident}
+                For Each Caja As TextBox In Velocidades.Concat({AltVisor, Alt50, Alt100, Alt150, Alt200, Alt250, Alt300, Ident})
                     TextLine = TextLine & vbTab & Caja.Text
                 Next
                 ' Energies in joules as Form10 computes them: grams times velocity squared over 2000.
-                For Each Caja As TextBox In New TextBox() {Velocidad0, Velocidad50, Velocidad100, Velocidad150, Velocidad200, Velocidad250, Velocidad300}
+                For Each Caja As TextBox In Velocidades
                     TextLine = TextLine & vbTab & Fix(Gramos.Text * Caja.Text ^ 2 / 2000)
                 Next
                 Registros(x) = TextLine & vbTab & Valor1gr

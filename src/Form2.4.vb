@@ -431,8 +431,10 @@ Partial Public Class Form2
 
         ' Grains to grams, using 15.432358 grains per gram. Example: 150 gr gives 9.72 g, shown as
         ' 9.7.
-        If MasaGrains.Text <> "" Then Masa = CDbl(MasaGrains.Text) / 15.432358
-        If MasaGrains.Text <> "" Then Gramos.Text = Format(Masa, "###0.0")
+        If MasaGrains.Text <> "" Then
+            Masa = CDbl(MasaGrains.Text) / 15.432358
+            Gramos.Text = Format(Masa, "###0.0")
+        End If
 
         CalculoVelocidades()
         CalculoEnergia()
