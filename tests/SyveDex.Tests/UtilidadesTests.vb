@@ -45,17 +45,21 @@ Public Class UtilidadesTests
                     Dim Calc As Form2 = Gui.Calculadora()
                     Gui.Elegir(Calc.RadioButtonComerciales)
                     Calc.Button3.PerformClick()
-                    For Each Respuesta In {"100", "860", "787", "100", "860", "700"}
+                    For Each Respuesta In {"100", "860", "787", "100", "860", "700", "100", "450", "400", "100", "400", "330"}
                         Gui.Respuestas.Enqueue(Respuesta)
                     Next
                     Dim Cajon As CajonSastre = Global.SyveDex.My.MyProject.Forms.CajonSastre
-                    Cajon.Calc_CB.PerformClick()
-                    Cajon.Calc_CB.PerformClick()
+                    For Vez As Integer = 1 To 4
+                        Cajon.Calc_CB.PerformClick()
+                    Next
                     Dim Coeficientes = Gui.Avisos.Select(Function(a) CDbl(a.Split("="c)(1))).ToList()
                     Assert.StartsWith("Coeficiente Balistico - Metodo Velocidad Terminal = ", Gui.Avisos(0))
                     ' A bullet that keeps more of its velocity over the same 100 m has the higher BC.
                     Assert.InRange(Coeficientes(0), 0.3, 0.6)
                     Assert.True(Coeficientes(0) > Coeficientes(1) And Coeficientes(1) > 0)
+                    ' 400 m/s is 1312 fps and 330 m/s 1083 fps, in the bands between 970 and 1370 fps.
+                    Assert.InRange(Coeficientes(2), 0.33, 0.35)
+                    Assert.InRange(Coeficientes(3), 0.15, 0.17)
                 End Sub)
     End Sub
 End Class
