@@ -520,6 +520,13 @@ Partial Public Class Form2
             ' 150 gr gives 9.72 g, shown as "9,7".
             PesoGramos = PesoGrains / 15.432358
             Gramos.Text = Format(PesoGramos, "###0.0")
+            ' As with the BC: once there is a velocity, the figures follow the new weight.
+            If Vini <> Nothing Then
+                CalculoVelocidades()
+                CalculoEnergia()
+                CalculoVuelo()
+                CalculoAdelanto()
+            End If
         End If
 L0:
         If Err.Number = 13 Then

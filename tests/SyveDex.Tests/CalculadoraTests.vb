@@ -74,6 +74,21 @@ Public Class CalculadoraTests
     End Sub
 
     <Fact>
+    Public Sub UnPesoNuevoRecalculaVelocidadesYEnergias()
+        Gui.Run(Sub()
+                    Dim Calc As Form2 = Gui.Calculadora()
+                    Gui.Elegir(Calc.RadioButtonComerciales)
+                    ' A row without data asks for Vo and the sight height.
+                    Gui.Respuestas.Enqueue("800") : Gui.Respuestas.Enqueue("4")
+                    Gui.ClicCabecera(Global.SyveDex.My.MyProject.Forms.Form7.DataGridView1, 20)
+                    Calc.MasaGrains.Text = "150"
+                    Calc.CBalistico.Text = "0,4"
+                    Calc.MasaGrains.Text = "180"
+                    Assert.Equal({"11,7", "3732"}, {Calc.Gramos.Text, Calc.Energia0.Text})
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AyudaAbreLaAyudaEnPdf()
         Gui.Run(Sub()
                     Dim Calc As Form2 = Gui.Calculadora()
