@@ -496,10 +496,6 @@ L0:
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         With Form13
             .DataGridView1.AllowUserToAddRows = True
-            ' With AllowUserToAddRows on, the grid keeps a blank new-row line at the end. The row
-            ' just added therefore sits at Count - 2, which is why j - 1 is used below.
-            .DataGridView1.Rows.Add()
-            Dim j As Integer = .DataGridView1.Rows.Count - 1
 
             If AltVisor.Text = "" Then
                 AlturaVisor = 3.81
@@ -532,11 +528,15 @@ L0:
                 If Velocidad50.Text <> "" And Velocidad100.Text <> "" And Velocidad150.Text <> "" And Velocidad200.Text <> "" And Velocidad250.Text <> "" And Velocidad300.Text <> "" And _
                     Alt50.Text <> "" And Alt100.Text <> "" And Alt150.Text <> "" And Alt200.Text <> "" And Alt250.Text <> "" And Alt300.Text <> "" Then
 
+                    ' With AllowUserToAddRows on, the grid keeps a blank new-row line at the end. The row
+                    ' just added therefore sits at Count - 2, which is why j - 1 is used below.
+                    .DataGridView1.Rows.Add()
+                    Dim j As Integer = .DataGridView1.Rows.Count - 1
                     .DataGridView1.Rows(j - 1).Cells(0).Value = diametro
                     .DataGridView1.Rows(j - 1).Cells(1).Value = Format(diametromm, "##,#")
                     .DataGridView1.Rows(j - 1).Cells(2).Value = NombreBala
                     .DataGridView1.Rows(j - 1).Cells(3).Value = Format(PesoGrains, "####")
-                    .DataGridView1.Rows(j - 1).Cells(4).Value = Format(PesoGramos, "#,#")
+                    .DataGridView1.Rows(j - 1).Cells(4).Value = Format(PesoGramos, "###0.0")
                     .DataGridView1.Rows(j - 1).Cells(5).Value = CB
                     .DataGridView1.Rows(j - 1).Cells(6).Value = Format(Vini, "####")
                     .DataGridView1.Rows(j - 1).Cells(7).Value = Vel50
@@ -567,6 +567,11 @@ L0:
                     ' inches. Example: 150 gr at 0.308 in gives about 0.226.
                     DSG = MasaGrains.Text / (7000 * Calibre.Text ^ 2)
                     .DataGridView1.Rows(j - 1).Cells(28).Value = DSG
+                    ' The list holds text, as when it is read from the file: the row-header click compares
+                    ' its cells with "".
+                    For Each Celda As DataGridViewCell In .DataGridView1.Rows(j - 1).Cells
+                        Celda.Value = CStr(Celda.Value)
+                    Next
                     ' The record is written only once it is complete, with the row's id, sight height,
                     ' energies and sectional density.
                     ' File number 1 is used directly, so it must not be open elsewhere when this runs.

@@ -48,6 +48,10 @@ Public Class MisCartuchosTests
                     Dim Fila = Lista(Calc).Rows.Cast(Of DataGridViewRow)().Single(Function(f) Not f.IsNewRow)
                     Assert.Equal("Mi 308 150 gr", Fila.Cells(2).Value)
                     Assert.Equal(Registro(20), CStr(Fila.Cells(20).Value))
+                    Assert.Equal("9,7", Fila.Cells(4).Value)
+                    ' Chosen in the same session, it fills the calculator as after a restart.
+                    Gui.ClicCabecera(Fila.DataGridView, 0)
+                    Assert.Equal({Registro(7), Registro(19), Registro(21)}, {Calc.Velocidad50.Text, Calc.Alt300.Text, Calc.Energia0.Text})
 
                     ' A second cartridge gets the next index number.
                     Escribir(Calc, "Mi 308 otra")
@@ -62,6 +66,7 @@ Public Class MisCartuchosTests
                     Escribir(Calc, "")
                     Assert.Contains("Faltan datos imprescindibles", Gui.Avisos)
                     Assert.False(IO.File.Exists(Module1.Ruta))
+                    Assert.Empty(Global.SyveDex.My.MyProject.Forms.Form13.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(f) Not f.IsNewRow))
                 End Sub)
     End Sub
 
