@@ -48,6 +48,13 @@ Public Class CatalogoTests
                     Assert.Equal({"100", "130", "150"}, Pesos.Take(3))
                     Assert.Equal("286", Pesos(11))
                     Assert.True(Pesos(12) = "")
+
+                    ' Decimals less than 1 apart are in order too, both ways.
+                    Dim Coeficientes As String() = {"0,35", "0,36", "0,38", "0,4", "0,4", "0,405", "0,436", "0,45", "0,45", "0,45", "0,45", "0,48"}
+                    Gui.ClicCabecera(Rejilla, -1, 5)
+                    Assert.Equal(Coeficientes, Rejilla.Rows.Cast(Of DataGridViewRow)().Take(12).Select(Function(f) CStr(f.Cells(5).Value)))
+                    Gui.ClicCabecera(Rejilla, -1, 5)
+                    Assert.Equal(Coeficientes.Reverse(), Rejilla.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CStr(f.Cells(5).Value)).Where(Function(v) v <> ""))
                 End Sub)
     End Sub
 
