@@ -27,15 +27,21 @@ Public Class CajonSastre
 
             Dim CB, Crono_D, Vel0, VelC, V2, V1, V1s, V2s, LogV1, LogV2 As Double
             Crono_D = 0
-            ' An empty, cancelled or non-numeric InputBox answer makes CType throw an
-            ' InvalidCastException.
-            Crono_D = CType(InputBox("Distancia al cronógrafo en metros"), Double)
+            ' An empty, cancelled or non-numeric InputBox answer ends the calculation, with no
+            ' coefficient shown.
+            Dim Respuesta As String = InputBox("Distancia al cronógrafo en metros")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            Crono_D = CType(Respuesta, Double)
             ' Metres to feet, so 50 m gives 164.04 ft.
             Crono_D = Crono_D / 0.3048
-            Vel0 = CType(InputBox("Velocidad inicial en m/sg"), Double)
+            Respuesta = InputBox("Velocidad inicial en m/sg")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            Vel0 = CType(Respuesta, Double)
             ' m/s to ft/s, so 800 m/s gives 2624.67 fps; every velocity band below is in fps.
             Vel0 = Vel0 * 3.28084
-            VelC = CType(InputBox("Velocidad en el cronógrafo en m/sg"), Double)
+            Respuesta = InputBox("Velocidad en el cronógrafo en m/sg")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            VelC = CType(Respuesta, Double)
             VelC = VelC * 3.28084
             ' Each velocity goes through the same set of bands; the bands share their end points,
             ' so a value on a boundary is set by the later If that matches it, e.g. 1800 ends in
@@ -97,11 +103,17 @@ Public Class CajonSastre
         If Form2.RadioButtonInglesas.Checked = True Then
             Dim CB, Crono_D, Vel0, VelC, V2, V1, V1s, V2s, LogV1, LogV2 As Double
             Crono_D = 0
-            Crono_D = CType(InputBox("Distance chronographs (yds)"), Double)
+            Dim Respuesta As String = InputBox("Distance chronographs (yds)")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            Crono_D = CType(Respuesta, Double)
             ' Yards to feet, so 50 yd gives 150 ft.
             Crono_D = Crono_D * 3
-            Vel0 = CType(InputBox("Muzzle velocity (fsp)"), Double)
-            VelC = CType(InputBox("Terminal velocity in chronograph (fps)"), Double)
+            Respuesta = InputBox("Muzzle velocity (fsp)")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            Vel0 = CType(Respuesta, Double)
+            Respuesta = InputBox("Terminal velocity in chronograph (fps)")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            VelC = CType(Respuesta, Double)
             If Vel0 >= 2600 Then
                 V1s = 21789.89 - (546.6879482953588 * (Vel0 ^ (0.45)))
             End If

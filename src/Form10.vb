@@ -181,9 +181,9 @@ L0:
         If Calibre.Text <> "" Then
             diametro = Calibre.Text
             If diametro <> 0 Then
-                ' Inches to millimetres, truncated toward zero, so 0.308 in gives 7. Any calibre
-                ' under about 0.04 in gives 0.
-                diametromm = Fix(diametro * 25.4)
+                ' Inches to millimetres to one decimal, as the catalogue gives them, so 0.308 in
+                ' gives 7.8. Any calibre under about 0.002 in gives 0.
+                diametromm = Math.Round(diametro * 25.4, 1)
 
             End If
         End If
@@ -482,6 +482,11 @@ L0:
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
+        ' Without a coefficient the speeds would divide by zero.
+        If CBalistico.Text = "" Then
+            MsgBox("Faltan datos imprescindibles")
+            Exit Sub
+        End If
         ' The bar stays hidden until the speeds exist. It gets focus so that arrow keys change the
         ' angle and raise Scroll.
         HScrollBar1.Show()
@@ -497,8 +502,12 @@ L0:
         With Form13
             .DataGridView1.AllowUserToAddRows = True
 
+            ' The sight height in cm: the box, whether or not the bar has run since it was typed,
+            ' or 3.81 when it is empty.
             If AltVisor.Text = "" Then
                 AlturaVisor = 3.81
+            Else
+                AlturaVisor = AltVisor.Text
             End If
 
 
@@ -533,7 +542,7 @@ L0:
                     .DataGridView1.Rows.Add()
                     Dim j As Integer = .DataGridView1.Rows.Count - 1
                     .DataGridView1.Rows(j - 1).Cells(0).Value = diametro
-                    .DataGridView1.Rows(j - 1).Cells(1).Value = Format(diametromm, "##,#")
+                    .DataGridView1.Rows(j - 1).Cells(1).Value = Format(diametromm, "###0.0")
                     .DataGridView1.Rows(j - 1).Cells(2).Value = NombreBala
                     .DataGridView1.Rows(j - 1).Cells(3).Value = Format(PesoGrains, "####")
                     .DataGridView1.Rows(j - 1).Cells(4).Value = Format(PesoGramos, "###0.0")
@@ -545,9 +554,7 @@ L0:
                     .DataGridView1.Rows(j - 1).Cells(10).Value = Vel200
                     .DataGridView1.Rows(j - 1).Cells(11).Value = Vel250
                     .DataGridView1.Rows(j - 1).Cells(12).Value = Vel300
-                    ' Negating and multiplying by 100 turns the metre value from the scroll
-                    ' handler back into positive centimetres, so -0.05 shows as 5.
-                    .DataGridView1.Rows(j - 1).Cells(13).Value = AlturaVisor * (-100)
+                    .DataGridView1.Rows(j - 1).Cells(13).Value = AlturaVisor
                     .DataGridView1.Rows(j - 1).Cells(14).Value = Altura50
                     .DataGridView1.Rows(j - 1).Cells(15).Value = Altura100
                     .DataGridView1.Rows(j - 1).Cells(16).Value = Altura150
@@ -579,11 +586,11 @@ L0:
                     ' The record is 29 tab-separated fields ending in a carriage return. Any reader of this
                     ' file depends on this exact field order.
                     NuevaBala = diametro & Chr(9) & diametromm & Chr(9) & NombreBala & Chr(9) & PesoGrains & Chr(9) & Format(PesoGramos, "###0.0") & Chr(9) & CB & Chr(9) & _
-                    Vini & Chr(9) & Vel50 & Chr(9) & Vel100 & Chr(9) & Vel150 & Chr(9) & Vel200 & Chr(9) & Vel250 & Chr(9) & Vel300 & Chr(9) & AlturaVisor * (-100) & Chr(9) & Altura50 & Chr(9) & _
+                    Vini & Chr(9) & Vel50 & Chr(9) & Vel100 & Chr(9) & Vel150 & Chr(9) & Vel200 & Chr(9) & Vel250 & Chr(9) & Vel300 & Chr(9) & AlturaVisor & Chr(9) & Altura50 & Chr(9) & _
                     Altura100 & Chr(9) & Altura150 & Chr(9) & Altura200 & Chr(9) & Altura250 & Chr(9) & Altura300 & Chr(9) & NumId & Chr(9) & TextBox1.Text & Chr(9) & TextBox2.Text & Chr(9) & TextBox3.Text & Chr(9) & _
                     TextBox4.Text & Chr(9) & TextBox5.Text & Chr(9) & TextBox6.Text & Chr(9) & TextBox7.Text & Chr(9) & DSG & Chr(13)
                     ' A record is only written when both diameters are non-zero, which includes the calibres
-                    ' that truncate to 0 mm.
+                    ' that round to 0 mm.
                     If diametro <> 0 And diametromm <> 0 Then
                         Print(1, NuevaBala)
                     End If
@@ -726,10 +733,17 @@ L0:
         If CBalistico.Text <> "" Then
             CB = CBalistico.Text
         Else
-            ' Whatever is typed here becomes CB for this pass and for later CalcVelocidades runs.
-            CB = InputBox("Introduzca el Coeficiente Balístico: ")
+            ' Whatever is typed here becomes CB for this pass and for later CalcVelocidades runs;
+            ' a cancelled, empty or non-numeric answer leaves the bar without effect.
+            Dim Respuesta As String = InputBox("Introduzca el Coeficiente Balístico: ")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            CB = Respuesta
 
 
+        End If
+        If Velocidad0.Text = "" Then
+            MsgBox("Faltan datos imprescindibles o pulse antes Calcular")
+            Exit Sub
         End If
         Vini = Velocidad0.Text
         If AltVisor.Text = "" Then

@@ -23,8 +23,7 @@ Public Class Form11
         Dim x As Long = 0
         Dim Registro As String = linea
 
-        ' After 21 calls, campo holds the 21st non-empty field and linea has lost everything up to
-        ' it.
+        ' After 21 calls, campo holds the 21st field and linea has lost everything up to it.
         For x = 1 To 21
             Sep_por_tab(linea)
             campo = Sep_por_tabulador
@@ -76,12 +75,7 @@ Public Class Form11
     Sub Sep_por_tab(ByVal Cadena As String)
         Sep_por_tabulador = ""
 
-        ' Leading tabs are skipped, so consecutive tabs count as one separator and empty fields
-        ' are never returned as fields.
-        While Len(Cadena) > 0 And Mid(Cadena, 1, 1) = vbTab
-            Cadena = Mid(Cadena, 2)
-        End While
-
+        ' Two tabs in a row hold an empty field, which is returned as "".
         While Len(Cadena) > 0 And Mid(Cadena, 1, 1) <> vbTab
             Sep_por_tabulador = Sep_por_tabulador & Mid(Cadena, 1, 1)
             Cadena = Mid(Cadena, 2)
@@ -142,7 +136,7 @@ fin:
             Next
             If campo = Ident.Text Then
                 Dim Velocidades() As TextBox = {Velocidad0, Velocidad50, Velocidad100, Velocidad150, Velocidad200, Velocidad250, Velocidad300}
-                TextLine = Calibre.Text & vbTab & Fix(Calibre.Text * 25.4) & vbTab & Titulo.Text & vbTab & MasaGrains.Text & vbTab & Gramos.Text & vbTab & CBalistico.Text
+                TextLine = Calibre.Text & vbTab & Math.Round(Calibre.Text * 25.4, 1) & vbTab & Titulo.Text & vbTab & MasaGrains.Text & vbTab & Gramos.Text & vbTab & CBalistico.Text
                 For Each Caja As TextBox In Velocidades.Concat({AltVisor, Alt50, Alt100, Alt150, Alt200, Alt250, Alt300, Ident})
                     TextLine = TextLine & vbTab & Caja.Text
                 Next
@@ -188,7 +182,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles MasaGrains.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Gramos.Focus()
@@ -204,7 +198,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Gramos.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Calibre.Focus()
@@ -220,7 +214,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Calibre.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 AltVisor.Focus()
@@ -236,7 +230,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles AltVisor.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 CBalistico.Focus()
@@ -252,7 +246,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles CBalistico.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Velocidad0.Focus()
@@ -270,7 +264,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Velocidad0.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Velocidad50.Focus()
@@ -288,7 +282,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Velocidad50.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Velocidad100.Focus()
@@ -305,7 +299,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Velocidad100.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Velocidad150.Focus()
@@ -323,7 +317,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Velocidad150.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Velocidad200.Focus()
@@ -341,7 +335,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Velocidad200.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Velocidad250.Focus()
@@ -359,7 +353,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Velocidad250.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Velocidad300.Focus()
@@ -376,7 +370,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Velocidad300.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Alt50.Focus()
@@ -393,7 +387,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Alt50.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Alt100.Focus()
@@ -411,7 +405,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Alt100.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Alt150.Focus()
@@ -429,7 +423,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Alt150.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Alt200.Focus()
@@ -446,7 +440,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Alt200.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Alt250.Focus()
@@ -464,7 +458,7 @@ fin:
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles Alt250.KeyPress
 
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Or e.KeyChar = "." Then
             If e.KeyChar = vbCr Then
                 e.Handled = True
                 Alt300.Focus()
@@ -496,7 +490,8 @@ fin:
 
     Private Sub Gramos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gramos.TextChanged
         Dim valor As Double
-        If Not IsNumeric(Gramos.Text) Then Exit Sub
+        ' While the user types in the box, the text stays as typed: setting it would move the caret.
+        If Not IsNumeric(Gramos.Text) Or Gramos.Focused Then Exit Sub
         valor = CDbl(Gramos.Text)
         ' The value keeps one decimal, with the current culture's decimal separator.
         Gramos.Text = Format(valor, "###0.0")

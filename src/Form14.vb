@@ -44,8 +44,10 @@ Public Class Form14
             row = Lista.Rows(i)
             txt = ""
             For Each cell In row.Cells
+                ' A cell with no value adds its tab alone, so the later values stay under their headers.
+                txt += vbTab
                 If Not cell.Value Is Nothing Then
-                    txt += vbTab + cell.Value.ToString
+                    txt += cell.Value.ToString
                 End If
             Next cell
             yaxis = yPos + (count * printFont.GetHeight(e.Graphics))
@@ -61,5 +63,6 @@ Public Class Form14
             ' Reset so that the next print job starts again from the first row.
             i = 0
         End If
+        printFont.Dispose()
     End Sub
 End Class

@@ -83,6 +83,7 @@ Partial Public Class Form2
         Dim s As Size = Me.Size
 
         'Create in-memory bitmap and its associated Graphics object
+        If Me.memoryImage IsNot Nothing Then Me.memoryImage.Dispose()
         Me.memoryImage = New Bitmap(s.Width, s.Height, mygraphics)
 
         'Create in-memory bitmap associated with Graphic object
@@ -90,6 +91,7 @@ Partial Public Class Form2
 
         'Copy the screen into the in-memory bitmapt and clean up
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose() : mygraphics.Dispose()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles printDocument1.PrintPage
@@ -213,21 +215,36 @@ Partial Public Class Form2
         End If
     End Sub
     Sub CalculoVelocidadesIntroducidas()
-        Vini = InputBox("Introduzca velocidad inicial: ")
+        ' A cancelled, empty or non-numeric answer ends the entry at that prompt.
+        Dim Respuesta As String = InputBox("Introduzca velocidad inicial: ")
+        If Not IsNumeric(Respuesta) Then Exit Sub
+        Vini = Respuesta
         ' Velocidad0 shows the typed value without truncation, and the other boxes are cut with
         ' Fix.
         Velocidad0.Text = Vini
-        Vel50 = InputBox("Introduzca velocidad a los 50 m.: ")
+        Respuesta = InputBox("Introduzca velocidad a los 50 m.: ")
+        If Not IsNumeric(Respuesta) Then Exit Sub
+        Vel50 = Respuesta
         Velocidad50.Text = Fix(Vel50)
-        Vel100 = InputBox("Introduzca velocidad a los 100 m.: ")
+        Respuesta = InputBox("Introduzca velocidad a los 100 m.: ")
+        If Not IsNumeric(Respuesta) Then Exit Sub
+        Vel100 = Respuesta
         Velocidad100.Text = Fix(Vel100)
-        Vel150 = InputBox("Introduzca velocidad a los 150 m.: ")
+        Respuesta = InputBox("Introduzca velocidad a los 150 m.: ")
+        If Not IsNumeric(Respuesta) Then Exit Sub
+        Vel150 = Respuesta
         Velocidad150.Text = Fix(Vel150)
-        Vel200 = InputBox("Introduzca velocidad a los 200 m.: ")
+        Respuesta = InputBox("Introduzca velocidad a los 200 m.: ")
+        If Not IsNumeric(Respuesta) Then Exit Sub
+        Vel200 = Respuesta
         Velocidad200.Text = Fix(Vel200)
-        Vel250 = InputBox("Introduzca velocidad a los 250 m.: ")
+        Respuesta = InputBox("Introduzca velocidad a los 250 m.: ")
+        If Not IsNumeric(Respuesta) Then Exit Sub
+        Vel250 = Respuesta
         Velocidad250.Text = Fix(Vel250)
-        Vel300 = InputBox("Introduzca velocidad a los 300 m.: ")
+        Respuesta = InputBox("Introduzca velocidad a los 300 m.: ")
+        If Not IsNumeric(Respuesta) Then Exit Sub
+        Vel300 = Respuesta
         Velocidad300.Text = Fix(Vel300)
     End Sub
     Sub CalculoEnergia()

@@ -18,7 +18,9 @@ Partial Public Class Form2
         Label48.Show()
         Label49.Show()
         Label50.Show()
-        FactorCorreccion = 1.0#
+        ' The rise X · sin, in metres (yards in the imperial system), is added to heights in cm
+        ' (inches) when a loaded table is moved, so it is scaled by 100 (36).
+        FactorCorreccion = If(RadioButtonInglesas.Checked, 36, 100)
 
 
         '''''''''''''''''''''''''' DATOS DE PARTIDA ''''''''''''''''''''''''''''''''''''''''''
@@ -144,7 +146,7 @@ Partial Public Class Form2
             ' above does.
             AnguloElevacion = HScrollBar1.Value / 100
             grados = CInt(Fix(AnguloElevacion))
-            Minutos = Fix(AnguloElevacion - grados) * 60
+            Minutos = Fix((AnguloElevacion - grados) * 60)
             segundos = (AnguloElevacion * 3600)
             AnguloElevacion = AnguloElevacion * 2 * Math.PI / 360
             SenoAngElev = Math.Sin(AnguloElevacion)
@@ -391,7 +393,7 @@ Partial Public Class Form2
 
             AnguloElevacion = HScrollBar1.Value / 100
             grados = CInt(Fix(AnguloElevacion))
-            Minutos = Fix(AnguloElevacion - grados) * 60
+            Minutos = Fix((AnguloElevacion - grados) * 60)
             segundos = (AnguloElevacion * 3600)
             AnguloElevacion = AnguloElevacion * 2 * Math.PI / 360
             SenoAngElev = Math.Sin(AnguloElevacion)

@@ -47,6 +47,7 @@ Partial Public Class Form2
         Ancho = 20
         ' The 20×20 ellipse at (6, 2) is centred on the centre of the cross at (16, 12).
         gMyGraphics.DrawEllipse(pMyPen, izquierda, arriba, Alto, Ancho)
+        pMyPen.Dispose()
 
     End Sub
 
@@ -244,19 +245,23 @@ Partial Public Class Form2
         p7 = New Point(x7, y7)
 
 
+        lapizp.Dispose()
         lapizp = New Pen(Color.Gainsboro, 9)
 
         puntos = New Point() {p1, p2, p3, p4, p5, p6, p7}
         ' DrawCurve draws a cardinal spline through all seven points, so between points the curve
         ' can bulge past the entered heights.
         gMyGraphics.DrawCurve(Lapz, puntos)
+        pMyPen.Dispose() : Lapz.Dispose() : lapizp.Dispose()
     End Sub
 
 
     Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Drawing through CreateGraphics is not kept by the PictureBox and is lost when the
         ' control repaints.
-        GraficoTrayectoria(DibujoTrayectoria.CreateGraphics, DibujoTrayectoria.Width, DibujoTrayectoria.Height)
+        Using Dibujo As Graphics = DibujoTrayectoria.CreateGraphics
+            GraficoTrayectoria(Dibujo, DibujoTrayectoria.Width, DibujoTrayectoria.Height)
+        End Using
     End Sub
 
     Private Sub Label41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label41.Click
@@ -264,8 +269,9 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Sets the first zero and the height at 25 m. Commercial and own cartridges use the circle
-    ''' fit, and RadioButtonInglesas uses straight-line interpolation.
+    ''' Sets the first zero and the height at 25 m, and the second zero when the path falls
+    ''' through the line between 50 and 100. Commercial and own cartridges use the circle fit,
+    ''' and RadioButtonInglesas uses straight-line interpolation.
     ''' </summary>
     Private Sub PriCero()
         Dim a As Double
@@ -336,6 +342,12 @@ Partial Public Class Form2
                 Else
                     PrimerCero.Text = Format(raiznegativa, "###0.0")
                 End If
+                ' Above the line at 50 m and below it at 100 m, the path falls through it in
+                ' between: the far crossing is the second zero, which no window of SegunCero
+                ' covers.
+                If Alt50.Text >= 0 And Alt100.Text < 0 Then
+                    SegundoCero.Text = Format(Math.Max(raizpositiva, raiznegativa), "###0.0")
+                End If
                 ' The trajectory touches the line at 100 m without crossing it, so both zeros
                 ' become 100, replacing the circle result.
                 If Alt50.Text < 0 And Alt100.Text = 0 And Alt150.Text < 0 Then
@@ -400,12 +412,16 @@ Partial Public Class Form2
 
                 PrimerCero.Text = 50
             End If
+            ' Above the line at 50, the first zero lies before 50; a fall through the line by 100
+            ' is the second zero, which no window of SegunCero covers.
             If Alt50.Text > 0 Then
                 If Alt100.Text < 0 Then
-                    PrimerCero.Text = 50 + ((f * 50) / e / (1 + (f / e)))
+                    PrimerCero.Text = (d * 50) / f / (1 + (d / f))
+                    SegundoCero.Text = 50 + ((f * 50) / e / (1 + (f / e)))
                 End If
                 If Alt100.Text = 0 Then
-                    PrimerCero.Text = 100
+                    PrimerCero.Text = (d * 50) / f / (1 + (d / f))
+                    SegundoCero.Text = 100
                 End If
 
 
@@ -477,20 +493,23 @@ Partial Public Class Form2
                 z1 = y8 - y1
                 z8 = x2 - x4
                 z9 = y8 - y3
-                b = ((z0 * z11) - (z8 * z0) + (z6 * z8) - (z7 * z11)) / ((z1 * z8) - (z9 * z11))
-                If z11 <> 0 Then
-                    a = ((z6 - z0 - (b * z1)) / z11)
-                Else
-                    N = b * z9
-                    a = ((-N - z0) + z7) / z8
-                End If
-                c = -(x2 * x2) - (y8 * y8) - (a * x2) - (b * y8)
-                raizsegundocero = (-a + Math.Sqrt((a * a) - (4 * c))) / 2
-                raizsegundocero1 = (-a - Math.Sqrt((a * a) - (4 * c))) / 2
-                If raizsegundocero > raizsegundocero1 Then
-                    SegundoCero.Text = Format(raizsegundocero, "###0.0")
-                Else
-                    SegundoCero.Text = Format(raizsegundocero1, "###0.0")
+                ' As in the windows below, three heights on one straight line fit no circle.
+                If (z1 * z8) - (z9 * z11) <> 0 Then
+                    b = ((z0 * z11) - (z8 * z0) + (z6 * z8) - (z7 * z11)) / ((z1 * z8) - (z9 * z11))
+                    If z11 <> 0 Then
+                        a = ((z6 - z0 - (b * z1)) / z11)
+                    Else
+                        N = b * z9
+                        a = ((-N - z0) + z7) / z8
+                    End If
+                    c = -(x2 * x2) - (y8 * y8) - (a * x2) - (b * y8)
+                    raizsegundocero = (-a + Math.Sqrt((a * a) - (4 * c))) / 2
+                    raizsegundocero1 = (-a - Math.Sqrt((a * a) - (4 * c))) / 2
+                    If raizsegundocero > raizsegundocero1 Then
+                        SegundoCero.Text = Format(raizsegundocero, "###0.0")
+                    Else
+                        SegundoCero.Text = Format(raizsegundocero1, "###0.0")
+                    End If
                 End If
             End If
             If Alt150.Text >= 0 AndAlso Alt200.Text < 0 Then

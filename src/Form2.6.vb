@@ -46,13 +46,15 @@ Partial Public Class Form2
 
             'Cambios de idioma en Form5
             Form5.Label14.Text = "PESO" : Form5.Label13.Text = "LONGITUD" : Form5.Label43.Text = "ÁNGULOS" : Form5.Label15.Text = "ENERGÍA"
-            Form5.Label24.Text = "VELOCIDAD" : Form5.Label38.Text = "TEMPERATURA" : Form5.VOLVER.Text = "RETURN" : Form5.Label52.Text = "Gramos"
+            Form5.Label24.Text = "VELOCIDAD" : Form5.Label38.Text = "TEMPERATURA" : Form5.VOLVER.Text = "VOLVER" : Form5.Label52.Text = "Gramos"
             Form5.Label2.Text = "Libras" : Form5.Label3.Text = "Metros" : Form5.Label5.Text = "Yardas" : Form5.Label6.Text = "Pulgadas"
             Form5.Label4.Text = "Pies" : Form5.Label48.Text = "cm" : Form5.Label49.Text = "cm" : Form5.Label50.Text = "cm" : Form5.Label17.Text = "m"
             Form5.Label18.Text = "m" : Form5.Label19.Text = "m" : Form5.Label7.Text = "Julios" : Form5.Label8.Text = "Libras-pies"
             Form5.Label11.Text = "pies/s"
 
             TablaVisor.Text = "CREAR TABLA DEL VISOR"
+            GroupBox2.Text = "SISTÉMA MÉTRICO" : GroupBox3.Text = "SISTÉMA INGLÉS"
+            Me.Text = "CALCULADORA DE MONTERÍA. Corrección del disparo a animales en movimiento. Modificación de la trayectoria del proyectil."
 
             ' Label3 and Label4 read as one phrase: the distance one click moves the impact at 100
             ' m, followed by the unit.
@@ -64,6 +66,7 @@ Partial Public Class Form2
             VISOR.Label12.Text = "CLICK en sentido" : VISOR.Label15.Text = "CLICK en sentido"
             VISOR.Label17.Text = "CLICK en sentido" : VISOR.Label19.Text = "CLICK en sentido"
             VISOR.Label21.Text = "CLICK en sentido" : VISOR.Label23.Text = "CLICK en sentido"
+            VISOR.Label28.Text = "PARA OTRA DISTANCIA"
 
             RadioButtonInglesas.Text = "Sistema Anglosajón de Unidades"
 
@@ -110,6 +113,7 @@ Partial Public Class Form2
             Button2.Text = "CALCULADORAS TRADICIONALES" : Button5.Text = "AYUDA" : Button1.Text = "SALIR" : printButton.Text = "IMPRESORA"
             TablaVisor.Text = "CREAR TABLA DEL VISOR"
             GroupBox2.Text = "SISTÉMA MÉTRICO" : GroupBox3.Text = "SISTÉMA INGLÉS"
+            Me.Text = "CALCULADORA DE MONTERÍA. Corrección del disparo a animales en movimiento. Modificación de la trayectoria del proyectil."
             Retroceso.Text = "ENERGÍA DE RETROCESO"
             Button3.Text = "Utilidades"
             Label48.Text = "En rojo la trayectoria del proyectil"
@@ -146,6 +150,7 @@ Partial Public Class Form2
             VISOR.Label12.Text = "CLICK en sentido" : VISOR.Label15.Text = "CLICK en sentido"
             VISOR.Label17.Text = "CLICK en sentido" : VISOR.Label19.Text = "CLICK en sentido"
             VISOR.Label21.Text = "CLICK en sentido" : VISOR.Label23.Text = "CLICK en sentido"
+            VISOR.Label28.Text = "PARA OTRA DISTANCIA"
             RadioButtonInglesas.Text = "Sistema Anglosajón de Unidades"
 
             RadioButtonComerciales.Enabled = True

@@ -27,8 +27,8 @@ Public Class Form4
         InitializeComponent()
         ' From here on, any runtime error jumps straight to fin and skips the rest of the lookup,
         ' and the form is still built and returned. Lines above this statement are not covered by
-        ' it. Only error 91 produces a message at fin. Any other error, such as a diameter cell
-        ' that CDbl cannot convert, ends silently with an empty browser.
+        ' it. Error 91 asks for a cartridge at fin; any other error, such as a diameter cell that
+        ' CDbl cannot convert, shows its description there, with an empty browser.
         On Error GoTo fin
         Dim CLCLTO_Grs As Double
         ' Column 0 of the current row holds the diameter. With no row selected, CurrentRow is
@@ -59,8 +59,7 @@ Public Class Form4
             Case Is = 0.172
                 ' Column 2 holds the cartridge name, converted implicitly to String. An empty cell
                 ' leaves Calibre as Nothing, so InStr returns 0 and nothing matches. A DBNull
-                ' value cannot convert to String, so it raises an error that jumps to fin with no
-                ' message.
+                ' value cannot convert to String, so it raises an error that fin reports.
                 Calibre = Form7.DataGridView1.CurrentRow.Cells.Item(2).Value
                 Seleccion = "17 HMR"
                 ' CompareMethod.Text makes the search ignore case, so "17 hmr" matches as well.
@@ -75,7 +74,7 @@ Public Class Form4
                 Seleccion = "17 Mach"
                 TestPos = InStr(Calibre, Seleccion, CompareMethod.Text)
                 If TestPos > 0 Then
-                    Ruta = ("http://en.wikipedia.org/wiki/.17_HMR")
+                    Ruta = ("http://en.wikipedia.org/wiki/.17_HM2")
                     WebBrowser1.Navigate(Ruta)
                 End If
                 Seleccion = "17 Hornet"
@@ -871,18 +870,18 @@ Public Class Form4
                     Ruta = ("http://www.norma.cc/en/Products/Hunting/77-Japanese/")
                     WebBrowser1.Navigate(Ruta)
                 End If
-                ' This pair repeats the earlier "7.62x39" patterns with a different address.
-                ' Because it comes later, the page set here is the one that stays for those names.
+                ' This pair repeats the earlier "7.62x39" patterns. Because it comes later, the page
+                ' set here is the one that stays for those names, so it is the same page.
                 Seleccion = "7.62x39"
                 TestPos = InStr(Calibre, Seleccion, CompareMethod.Text)
                 If TestPos > 0 Then
-                    Ruta = ("http://en.wikipedia.org/wiki/7.62x39mm/")
+                    Ruta = ("http://en.wikipedia.org/wiki/7.62%C3%9739mm")
                     WebBrowser1.Navigate(Ruta)
                 End If
                 Seleccion = "7.62 x 39"
                 TestPos = InStr(Calibre, Seleccion, CompareMethod.Text)
                 If TestPos > 0 Then
-                    Ruta = ("http://en.wikipedia.org/wiki/7.62x39mm/")
+                    Ruta = ("http://en.wikipedia.org/wiki/7.62%C3%9739mm")
                     WebBrowser1.Navigate(Ruta)
                 End If
                 Seleccion = "7.62 RUSSIAN"
@@ -993,7 +992,7 @@ Public Class Form4
                 Seleccion = "338 RCM"
                 TestPos = InStr(Calibre, Seleccion, CompareMethod.Text)
                 If TestPos > 0 Then
-                    Ruta = ("http://en.wikipedia.org/wiki/.338_Remington_Ultra_Magnum")
+                    Ruta = ("http://en.wikipedia.org/wiki/.338_Ruger_Compact_Magnum")
                     WebBrowser1.Navigate(Ruta)
                 End If
                 Seleccion = "338 WIN. MAG."
@@ -1332,6 +1331,8 @@ fin:
         ' reached, so no message is shown.
         If Err.Number = 91 Then 'Variable de Objeto no establecida
             MsgBox("Seleccione un cartucho ")
+        ElseIf Err.Number <> 0 Then
+            MsgBox(Err.Description)
         End If
     End Sub
     Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted

@@ -30,9 +30,9 @@ Public Class Form5
             MOAS100.Text = ""
             MOAS200.Text = ""
         End If
-        If MOAS.Text <> "" Then
-            ' The text is converted to a number for this comparison, so it must parse. A zero, or
-            ' neither option checked on Form2, leaves the three results as they were.
+        ' Text that is not yet a number, such as a lone sign, leaves the three results as they were.
+        If IsNumeric(MOAS.Text) Then
+            ' A zero, or neither option checked on Form2, leaves the three results as they were.
             If MOAS.Text <> 0 Then
                 If Form2.RadioButtonComerciales.Checked = True Or Form2.RadioButtonMisCartuchos.Checked = True Then
                     ' 314.159 is 2π × 50, so this is the arc of one minute of angle at 50: 2π × 50

@@ -217,9 +217,8 @@ Public Class Form6
 
         DataGridView1.Rows(e.RowIndex).Selected = True
 
-        ' Index is the row's position in the grid's current order, so the same cartridge gets a
-        ' different number after the user sorts a column.
-        Form2.IndiceGrid.Text = DataGridView1.Rows(e.RowIndex).Index
+        ' The header holds the row's place in the table, which a sort does not change.
+        Form2.IndiceGrid.Text = DataGridView1.Rows(e.RowIndex).HeaderCell.Value
         Form2.Label51.Visible = False ' para desactivar el aviso de primera vez.
         Form2.HScrollBar1.Show()    ' Hacemos que se visualice la barra de selección de distancias.
 
@@ -252,9 +251,14 @@ Public Class Form6
 
             ' Recuperamos la vel inicial directamente oor si acaso luego la necesitará el programa
             ' mientras no sea leida de los datos almacenados
-            Vini = InputBox("¿Velocidad inicial: ?")
+            ' A cancelled, empty or non-numeric answer ends the choice here.
+            Dim Respuesta As String = InputBox("¿Velocidad inicial: ?")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            Vini = Respuesta
             ' Solicitando datos de la Altura al Visor
-            AlturaVisor = InputBox("¿Altura del visor en cm.: ?")
+            Respuesta = InputBox("¿Altura del visor en cm.: ?")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            AlturaVisor = Respuesta
             ' AltVisor has to hold the height before CalculoVelocidades runs, as the comment below
             ' notes.
             Form2.AltVisor.Text = AlturaVisor
@@ -290,9 +294,11 @@ Public Class Form6
                 Form2.CalculoVelocidades() ' Nos debe tener informado el Label CalculoVelocidades
             Else 'Todas las velocidades han sido leidas
                 Vini = DataGridView1.Rows(e.RowIndex).Cells(6).Value
-                ' Each speed is written only when its cell is not empty. An empty cell leaves
-                ' Vel50 to Vel300 holding whatever they had before, because they are not reset
-                ' here.
+                ' Each figure is written only when its cell is not empty. An empty cell leaves it
+                ' at 0, or its box empty, not at the last cartridge's.
+                Vel50 = 0 : Vel100 = 0 : Vel150 = 0 : Vel200 = 0 : Vel250 = 0 : Vel300 = 0
+                Altura50 = 0 : Altura100 = 0 : Altura150 = 0 : Altura200 = 0 : Altura250 = 0 : Altura300 = 0
+                Form2.Energia0.Text = "" : Form2.Energia50.Text = "" : Form2.Energia100.Text = "" : Form2.Energia150.Text = "" : Form2.Energia200.Text = "" : Form2.Energia250.Text = "" : Form2.Energia300.Text = ""
                 If (DataGridView1.Rows(e.RowIndex).Cells(7).Value) <> "" Then Vel50 = DataGridView1.Rows(e.RowIndex).Cells(7).Value '50
                 If (DataGridView1.Rows(e.RowIndex).Cells(8).Value) <> "" Then Vel100 = DataGridView1.Rows(e.RowIndex).Cells(8).Value '100
                 If (DataGridView1.Rows(e.RowIndex).Cells(9).Value) <> "" Then Vel150 = DataGridView1.Rows(e.RowIndex).Cells(9).Value '150

@@ -177,7 +177,9 @@ Partial Public Class Form7
         DataGridView1.SelectionMode = DataGridViewSelectionMode.RowHeaderSelect
         DataGridView1.Rows(e.RowIndex).Selected = True
 
-        My.Forms.Form2.IndiceGrid.Text = DataGridView1.Rows(e.RowIndex).Index
+        ' The header holds the row's place in the catalogue, which a sort does not change; the list
+        ' of my cartridges sets none, and gives the row's place.
+        My.Forms.Form2.IndiceGrid.Text = If(DataGridView1.Rows(e.RowIndex).HeaderCell.Value, DataGridView1.Rows(e.RowIndex).Index)
         My.Forms.Form2.Label51.Visible = False
         My.Forms.Form2.HScrollBar1.Show()
 
@@ -204,8 +206,13 @@ Partial Public Class Form7
         If VelIniLeida = False Then
             ' Only reached when the chosen row has no Vo, so the user supplies the starting values
             ' by hand.
-            Vini = InputBox("¿Velocidad inicial: ?")
-            AlturaVisor = CDbl(InputBox("¿Altura del visor en cm.: ?"))
+            ' A cancelled, empty or non-numeric answer ends the choice here.
+            Dim Respuesta As String = InputBox("¿Velocidad inicial: ?")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            Vini = Respuesta
+            Respuesta = InputBox("¿Altura del visor en cm.: ?")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            AlturaVisor = CDbl(Respuesta)
             My.Forms.Form2.AltVisor.Text = AlturaVisor
             My.Forms.Form2.CalculoVelocidades()
             My.Forms.Form2.CalculoEnergia()
@@ -223,10 +230,11 @@ Partial Public Class Form7
             My.Forms.Form2.Gramos.Text = DataGridView1.Rows(e.RowIndex).Cells(4).Value
             My.Forms.Form2.CBalistico.Text = DataGridView1.Rows(e.RowIndex).Cells(5).Value
 
-            ' Cañon is indexed from 1, like the catalogue table, so my cartridges have none. A value
-            ' of 0 leaves LCañon with whatever it showed before.
-            If sender Is Me.DataGridView1 AndAlso Cañon(DataGridView1.Rows(e.RowIndex).Index + 1) <> 0 Then
-                My.Forms.Form2.LCañon.Text = Cañon(DataGridView1.Rows(e.RowIndex).Index + 1)
+            ' Cañon is indexed from 1, like the catalogue table, so my cartridges have none; the
+            ' header holds the row's place in the table, whatever the sort. A value of 0 leaves
+            ' LCañon with whatever it showed before.
+            If sender Is Me.DataGridView1 AndAlso Cañon(DataGridView1.Rows(e.RowIndex).HeaderCell.Value + 1) <> 0 Then
+                My.Forms.Form2.LCañon.Text = Cañon(DataGridView1.Rows(e.RowIndex).HeaderCell.Value + 1)
             End If
 
             If DataGridView1.Rows(e.RowIndex).Cells(6).Value = "" Then
@@ -237,6 +245,12 @@ Partial Public Class Form7
 
             Else
                 Vini = DataGridView1.Rows(e.RowIndex).Cells(6).Value
+                ' An empty cell leaves its figure at 0, or its box empty, not at the last cartridge's.
+                Vel50 = 0 : Vel100 = 0 : Vel150 = 0 : Vel200 = 0 : Vel250 = 0 : Vel300 = 0
+                Altura50 = 0 : Altura100 = 0 : Altura150 = 0 : Altura200 = 0 : Altura250 = 0 : Altura300 = 0
+                With My.Forms.Form2
+                    .Energia0.Text = "" : .Energia50.Text = "" : .Energia100.Text = "" : .Energia150.Text = "" : .Energia200.Text = "" : .Energia250.Text = "" : .Energia300.Text = ""
+                End With
                 If DataGridView1.Rows(e.RowIndex).Cells(7).Value <> "" Then Vel50 = DataGridView1.Rows(e.RowIndex).Cells(7).Value
                 If DataGridView1.Rows(e.RowIndex).Cells(8).Value <> "" Then Vel100 = DataGridView1.Rows(e.RowIndex).Cells(8).Value
                 If DataGridView1.Rows(e.RowIndex).Cells(9).Value <> "" Then Vel150 = DataGridView1.Rows(e.RowIndex).Cells(9).Value

@@ -119,6 +119,7 @@ Public Class Form8
         ' DrawCurve fits a smooth spline through the seven stations, so the line between them is
         ' interpolated rather than computed.
         gMyGraphics.DrawCurve(myPen, myPointsArray)
+        myPen.Dispose() : Mypen1.Dispose() : myPen3.Dispose()
     End Sub
 
     ''' <summary>
@@ -149,6 +150,7 @@ Public Class Form8
         Dim myPen3 As Pen = New Pen(Color.Gainsboro, 9)
         myPointsArray = New Point() {Piinicial, Pi1, Pi2, Pi3, Pi4, Pi5, Pifinal}
         gMyGraphics.DrawCurve(myPen, myPointsArray)
+        myPen.Dispose() : Mypen1.Dispose() : myPen3.Dispose()
     End Sub
 
     ''' <summary>
@@ -213,9 +215,11 @@ Public Class Form8
     Private Sub Grafico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Grafico.Click
         ' The strip is cleared first so earlier curves do not stay under the new ones. The blue
         ' curve is drawn after the red one and covers it where they meet.
-        DibujoTrayectoria.CreateGraphics().Clear(Color.Lime)
-        GraficoTrayectoria1(DibujoTrayectoria.CreateGraphics(), DibujoTrayectoria.Width, DibujoTrayectoria.Height)
-        GraficoTrayectoria2(DibujoTrayectoria.CreateGraphics(), DibujoTrayectoria.Width, DibujoTrayectoria.Height)
+        Using Dibujo As Graphics = DibujoTrayectoria.CreateGraphics()
+            Dibujo.Clear(Color.Lime)
+            GraficoTrayectoria1(Dibujo, DibujoTrayectoria.Width, DibujoTrayectoria.Height)
+            GraficoTrayectoria2(Dibujo, DibujoTrayectoria.Width, DibujoTrayectoria.Height)
+        End Using
     End Sub
 
     Private Sub GroupBox1_Enter(sender As System.Object, e As System.EventArgs) Handles GroupBox1.Enter

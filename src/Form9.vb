@@ -283,8 +283,13 @@ Public Class Form9
         ' Without a catalogue velocity, the user supplies Vo and sight height. Form2 then computes
         ' velocities, energy, flight and lead in this order.
         If VelIniLeida = False Then
-            Vini = InputBox("¿Velocidad inicial: ?")
-            AlturaVisor = InputBox("¿Altura del visor en cm.: ?")
+            ' A cancelled, empty or non-numeric answer ends the choice here.
+            Dim Respuesta As String = InputBox("¿Velocidad inicial: ?")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            Vini = Respuesta
+            Respuesta = InputBox("¿Altura del visor en cm.: ?")
+            If Not IsNumeric(Respuesta) Then Exit Sub
+            AlturaVisor = Respuesta
             Form2.AltVisor.Text = AlturaVisor
             Form2.CalculoVelocidades()
             Form2.CalculoEnergia()
@@ -309,8 +314,11 @@ Public Class Form9
 
             Else
                 ' Each value below is copied only when its cell is non-empty. An empty cell leaves
-                ' the module variable or Form2 field as the previously selected cartridge set it.
+                ' a speed, height or energy at 0, or its box empty, not at the last cartridge's.
                 Vini = DataGridView1.Rows(e.RowIndex).Cells(6).Value
+                Vel50 = 0 : Vel100 = 0 : Vel150 = 0 : Vel200 = 0 : Vel250 = 0 : Vel300 = 0
+                Altura50 = 0 : Altura100 = 0 : Altura150 = 0 : Altura200 = 0 : Altura250 = 0 : Altura300 = 0
+                Form2.Energia0.Text = "" : Form2.Energia50.Text = "" : Form2.Energia100.Text = "" : Form2.Energia150.Text = "" : Form2.Energia200.Text = "" : Form2.Energia250.Text = "" : Form2.Energia300.Text = ""
                 If DataGridView1.Rows(e.RowIndex).Cells(7).Value <> "" Then
                     Vel50 = DataGridView1.Rows(e.RowIndex).Cells(7).Value
                 End If

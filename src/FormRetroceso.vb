@@ -68,6 +68,9 @@ Public Class FormRetroceso
 
     Private Sub Calculo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calculo.Click
 
+        ' A box that does not convert, such as the empty weight, jumps to L0 with a type mismatch
+        ' (error 13), which is reported.
+        On Error GoTo L0
         Dim Peso As Double
         Dim PesoArma As Double
 
@@ -83,7 +86,7 @@ Public Class FormRetroceso
         If (Form2.RadioButtonInglesas.Checked = True) Then
 
             ' The text is converted to Double under the current culture. Empty or non-numeric
-            ' input throws, and a zero weight gives Infinity or NaN instead of an error.
+            ' input goes to L0, and a zero weight gives Infinity or NaN instead of an error.
             PesoArma = Arma.Text
 
             ' Cuanta energía de pólvora añadida
@@ -129,6 +132,10 @@ Public Class FormRetroceso
             RetrocesoEnJulios = RetrocesoEnMetros * 1.356
             Resultado2.Text = Format(RetrocesoEnJulios, "#0.0")
 
+        End If
+L0:
+        If Err.Number = 13 Then
+            MsgBox(Err.Description)
         End If
 
     End Sub

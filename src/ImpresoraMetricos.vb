@@ -68,9 +68,10 @@ Public Class ImpresoraMetricos
 
                 count = count + 1
                 ' modificar el valor junto al encabezado
+                ' A cell with no value adds its tab alone, so the later values stay under their headers.
+                tempStr = tempStr & vbTab
                 If Not rowCell.Value Is Nothing Then
-                    ' A cell with no value adds neither text nor tab.
-                    tempStr = tempStr & vbTab & rowCell.Value.ToString
+                    tempStr = tempStr & rowCell.Value.ToString
                 End If
 
             Next
@@ -98,6 +99,7 @@ Public Class ImpresoraMetricos
             ' Reset so a later print starts again from the first row.
             i = 0
         End If
+        printFont.Dispose()
 
     End Sub
 

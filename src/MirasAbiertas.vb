@@ -1,7 +1,7 @@
 Public Class MirasAbiertas
 
     Dim Dist As Double   ' DISTANCIA EN METROS
-    Dim Porcion As Integer  ' PORCION DE PUNTO DE MIRA EN CENTIMETROS
+    Dim Porcion As Double  ' PORCION DE PUNTO DE MIRA EN CENTIMETROS
     Dim DAP As Double   'DISTANCIA ENTRE ALZA Y PUNTO DE MIRA EN CENTIMETROS
 
     Dim gMyGraphics As System.Drawing.Graphics  ' Object for my Graphics
@@ -23,12 +23,13 @@ Public Class MirasAbiertas
 
     Private Sub Calculo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calculo.Click
 
-        ' Val reads the leading number and gives 0 for non-numeric text; a DAP of 0 makes the
-        ' division give infinity or NaN instead of an error.
+        ' Val reads the leading number and gives 0 for non-numeric text; a DAP of 0, with no
+        ' sight line to divide by, shows no result.
         Dist = (Val(Distancia.Text)) * 1000
-        ' Porcion is Integer, so the value is rounded to even: 0.5 becomes 0 and 1.5 becomes 2.
+        ' Porcion keeps a fraction, so half a unit of front sight gives half the deviation.
         Porcion = (Val(PuntoMira.Text))
         DAP = (Val(DistAlzaPunto.Text)) * 100
+        If DAP = 0 Then Exit Sub
 
         ' With the defaults 100, 1 and 42: 100000 * 1 / 4200 shows "23.8 cm a 100 metros".
         Resultado.Text = Format(Dist * Porcion / DAP, "###0.0") & " cm a " & Distancia.Text & " metros"
@@ -86,6 +87,7 @@ Public Class MirasAbiertas
         Dim PlantillaPMira_RojoRecto_Oblicuo() As Point
         PlantillaPMira_RojoRecto_Oblicuo = New Point() {P13, P44}
         gMyGraphics.DrawLines(Pens.Red, PlantillaPMira_RojoRecto_Oblicuo)
+        gMyGraphics.Dispose()
 
 
         ' Label6 stays hidden from construction until the diagram is first drawn.

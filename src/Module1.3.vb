@@ -6,21 +6,18 @@ Partial Module Module1
         For i = 1 To UBound(DatosMetricos) - 1
             linea = DatosMetricos(i)
             Sep_por_tab(linea)
-            ' The Double round-trip makes the field numeric; empty or non-numeric text throws
-            ' here.
-            Temp = Sep_por_tabulador
-            DatosMetricosDesmenuzados(i, 1) = Temp
+            ' The Double round-trip makes the field numeric; non-numeric text throws here. An empty
+            ' field is left empty, as the lists read "" as a figure the catalogue lacks.
+            If Sep_por_tabulador <> "" Then Temp = Sep_por_tabulador : DatosMetricosDesmenuzados(i, 1) = Temp
             Sep_por_tab(linea)
-            Temp = Sep_por_tabulador
-            DatosMetricosDesmenuzados(i, 2) = Temp
+            If Sep_por_tabulador <> "" Then Temp = Sep_por_tabulador : DatosMetricosDesmenuzados(i, 2) = Temp
             Sep_por_tab(linea)
             tmp = Sep_por_tabulador
             tmp = MostrarTexto(tmp)
             DatosMetricosDesmenuzados(i, 3) = tmp
             For cont = 4 To 29
                 Sep_por_tab(linea)
-                Temp = Sep_por_tabulador
-                DatosMetricosDesmenuzados(i, cont) = Temp
+                If Sep_por_tabulador <> "" Then Temp = Sep_por_tabulador : DatosMetricosDesmenuzados(i, cont) = Temp
             Next cont
         Next i
     End Sub
@@ -42,29 +39,22 @@ Partial Module Module1
         For i = 1 To UBound(DatosIngleses) - 1
             linea = DatosIngleses(i)
             Sep_por_tab(linea)
-            Temp = Sep_por_tabulador
-            DatosInglesesDesmenuzados(i, 1) = Temp
+            If Sep_por_tabulador <> "" Then Temp = Sep_por_tabulador : DatosInglesesDesmenuzados(i, 1) = Temp
             Sep_por_tab(linea)
-            Temp = Sep_por_tabulador
-            DatosInglesesDesmenuzados(i, 2) = Temp
+            If Sep_por_tabulador <> "" Then Temp = Sep_por_tabulador : DatosInglesesDesmenuzados(i, 2) = Temp
             Sep_por_tab(linea)
             tmp = Sep_por_tabulador
             DatosInglesesDesmenuzados(i, 3) = tmp
             For cont = 4 To 29
                 Sep_por_tab(linea)
-                Temp = Sep_por_tabulador
-                DatosInglesesDesmenuzados(i, cont) = Temp
+                If Sep_por_tabulador <> "" Then Temp = Sep_por_tabulador : DatosInglesesDesmenuzados(i, cont) = Temp
             Next cont
         Next i
     End Sub
 
     Sub Sep_por_tab(ByVal Cadena As String)
         Sep_por_tabulador = ""
-        ' Runs of tabs are skipped, so an empty field yields no value and later columns shift
-        ' left.
-        Do While Len(Cadena) > 0 And Mid(Cadena, 1, 1) = vbTab
-            Cadena = Mid(Cadena, 2)
-        Loop
+        ' Two tabs in a row hold an empty field, which yields "" and keeps later columns in place.
         Do While Len(Cadena) > 0 And Mid(Cadena, 1, 1) <> vbTab
             Sep_por_tabulador = Sep_por_tabulador & Mid(Cadena, 1, 1)
             Cadena = Mid(Cadena, 2)

@@ -28,7 +28,7 @@ Public Class VISOR
             Label25.Text = "m.  girar"
             Label26.Text = "CLICK en sentido"
 
-            If e.KeyChar = Convert.ToChar(Keys.Enter) Then
+            If e.KeyChar = Convert.ToChar(Keys.Enter) Or e.KeyChar = "." Then
                 If e.KeyChar = Chr(13) Then
                     e.Handled = True
                     ' Clickmm and the Form2 heights are converted from text implicitly, using the
@@ -226,30 +226,30 @@ Public Class VISOR
             Label8.Text = "0 to 150 yd"
             Label9.Text = "0 to 200 yd" : Label10.Text = "0 to 250 yd" : Label11.Text = "0 to 300 yd"
 
-            If e.KeyChar = Convert.ToChar(Keys.Enter) Then
+            If e.KeyChar = Convert.ToChar(Keys.Enter) Or e.KeyChar = "." Then
                 If e.KeyChar = Chr(13) Then
                     e.Handled = True
                     If Not Clickmm.Text = "" Then
-                        MOAS_DBL = 29.08882086657216 / Clickmm.Text
+                        ' One minute of angle is 29.09 mm at 100 m, and 0.9144 times that at 100 yd.
+                        MOAS_DBL = 29.08882086657216 * 0.9144 / Clickmm.Text
                         MOAS.Text = Format(MOAS_DBL, "###0")
                     End If
                     If Not Clickmm.Text = "" Then
 
-                        ' The divisors 45.72 to 274.32 are 50 to 300 yards in metres (multiples of
-                        ' 0.9144), so the per-100 m click formula still applies when the table is
-                        ' in yards. Example: height 2 at 50 yd with a 10 mm click gives 20 / 4.572
-                        ' ≈ 4.37, rounded to 4.
-                        a50 = Math.Round((Form2.Alt50.Text * 10) / (45.72 * (Clickmm.Text) / 100))
+                        ' The click moves the impact Clickmm mm at 100 yd, so D / 100 times that at D
+                        ' yd, and the heights in inches are 25.4 mm each. Example: height 2 at 50 yd
+                        ' with a 10 mm click gives 50.8 / 5 ≈ 10.2, rounded to 10.
+                        a50 = Math.Round((Form2.Alt50.Text * 25.4) / (50 * (Clickmm.Text) / 100))
                         NClick50.Text = Math.Abs(a50)
-                        a100 = Math.Round((Form2.Alt100.Text * 10) / (91.44 * (Clickmm.Text) / 100))
+                        a100 = Math.Round((Form2.Alt100.Text * 25.4) / (100 * (Clickmm.Text) / 100))
                         NClick100.Text = Math.Abs(a100)
-                        a150 = Math.Round((Form2.Alt150.Text * 10) / (137.16 * (Clickmm.Text) / 100))
+                        a150 = Math.Round((Form2.Alt150.Text * 25.4) / (150 * (Clickmm.Text) / 100))
                         NClick150.Text = Math.Abs(a150)
-                        a200 = Math.Round((Form2.Alt200.Text * 10) / (182.88 * (Clickmm.Text) / 100))
+                        a200 = Math.Round((Form2.Alt200.Text * 25.4) / (200 * (Clickmm.Text) / 100))
                         NClick200.Text = Math.Abs(a200)
-                        a250 = Math.Round((Form2.Alt250.Text * 10) / (228.6 * (Clickmm.Text) / 100))
+                        a250 = Math.Round((Form2.Alt250.Text * 25.4) / (250 * (Clickmm.Text) / 100))
                         NClick250.Text = Math.Abs(a250)
-                        a300 = Math.Round((Form2.Alt300.Text * 10) / (274.32 * (Clickmm.Text) / 100))
+                        a300 = Math.Round((Form2.Alt300.Text * 25.4) / (300 * (Clickmm.Text) / 100))
                         NClick300.Text = Math.Abs(a300)
 
                         ' The "CLICK en sentido" captions are blanked because the English
@@ -426,11 +426,11 @@ Public Class VISOR
     ''' distance of 75 gives 1 and 25 gives 3.
     ''' </summary>
     Private Sub HallarElvUsuario()
-        If Not DistUsuario.Text = "" Then
+        If IsNumeric(DistUsuario.Text) Then
 
-            ' An empty box leaves Xusuario and AlturaUsuario from the previous call. A distance
-            ' over 300 updates Xusuario but keeps the old height. In both cases the click count
-            ' below is still recomputed.
+            ' An empty box, or one that holds no number yet such as a lone sign, leaves Xusuario
+            ' and AlturaUsuario from the previous call. A distance over 300 updates Xusuario but
+            ' keeps the old height. In both cases the click count below is still recomputed.
             Xusuario = DistUsuario.Text
             If Xusuario >= 0 And Xusuario < 100 Then
                 AlturaUsuario = ((Xusuario - 50) * (Form2.Alt100.Text - Form2.Alt50.Text)) / 50 + Form2.Alt50.Text
@@ -459,11 +459,13 @@ Public Class VISOR
 
         End If
 
-        If Not Clickmm.Text = "" Then
+        ' A distance of 0 gives no click count.
+        If Not Clickmm.Text = "" And Xusuario <> 0 Then
             Dim a_usu As Double
             ' Same click formula as the fixed rows, with the typed distance in place of 50–300.
-            ' With height 1 at 75 and a 10 mm click, 10 / 7.5 ≈ 1.33 gives 1 click.
-            a_usu = Math.Round(AlturaUsuario * 10 / (Xusuario * (Clickmm.Text) / 100))
+            ' With height 1 at 75 and a 10 mm click, 10 / 7.5 ≈ 1.33 gives 1 click; in the imperial
+            ' system the height is in inches, 25.4 mm each.
+            a_usu = Math.Round(AlturaUsuario * If(Form2.RadioButtonInglesas.Checked, 25.4, 10) / (Xusuario * (Clickmm.Text) / 100))
             NClick_usu.Text = Math.Abs(a_usu)
 
             If Form2.RadioButtonComerciales.Checked Or Form2.RadioButtonMisCartuchos.Checked Then
@@ -505,6 +507,7 @@ Public Class VISOR
         ' using the CreateGraphics method which lets you
         ' create a graphics object from the current form.
         Dim myGraphics As Graphics = Me.CreateGraphics()
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
 
         ' Create a rectangle from the size of the current
         ' form and assign the form's height and width to
@@ -524,6 +527,7 @@ Public Class VISOR
         ' it in 'memoryGraphics' which is inturn saved
         ' in 'memoryImage'.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose() : myGraphics.Dispose()
     End Sub
 
 
@@ -565,13 +569,13 @@ Public Class VISOR
     End Sub
 
     Private Sub MOAS__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MOAS.KeyPress
-        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Or e.KeyChar = "." Then
             If e.KeyChar = Chr(13) Then
                 e.Handled = True
                 ' MOAS holds the denominator, so 4 gives 1/4 × 29.0888 = 7.27, written back to
-                ' Clickmm with two decimals. A zero skips the reciprocal, and Clickmm keeps its
-                ' previous value.
-                If Not MOAS.Text = 0 Then
+                ' Clickmm with two decimals. A zero, or a box without a number, skips the
+                ' reciprocal, and Clickmm keeps its previous value.
+                If IsNumeric(MOAS.Text) AndAlso MOAS.Text <> 0 Then
                     MOAS_DBL = 1 / MOAS.Text
                     Clickmm.Text = Format(MOAS_DBL * 29.08882086657216, "###0.00")
                 End If

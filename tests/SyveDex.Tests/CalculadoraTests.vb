@@ -46,6 +46,15 @@ Public Class CalculadoraTests
                     Assert.Equal("http://en.wikipedia.org/wiki/.308_Winchester", GetType(Form4).GetField("Ruta", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Pagina))
 
                     Pagina.Volver.PerformClick()
+                    ' Each cartridge its own page, where two names share a diameter.
+                    Dim Rejilla As DataGridView = Global.SyveDex.My.MyProject.Forms.Form7.DataGridView1
+                    For Each Cartucho In {({"0,312", "7.62x39 123 gr FMJ", "http://en.wikipedia.org/wiki/7.62%C3%9739mm"}), ({"0,338", "338 RCM 225 gr SP", "http://en.wikipedia.org/wiki/.338_Ruger_Compact_Magnum"})}
+                        Rejilla.Rows(20).Cells(0).Value = Cartucho(0) : Rejilla.Rows(20).Cells(2).Value = Cartucho(1)
+                        Rejilla.CurrentCell = Rejilla.Rows(20).Cells(0)
+                        Calc.Wiki.PerformClick()
+                        Assert.Equal(Cartucho(2), GetType(Form4).GetField("Ruta", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Global.SyveDex.My.MyProject.Forms.Form4))
+                        Global.SyveDex.My.MyProject.Forms.Form4.Volver.PerformClick()
+                    Next
                     Global.SyveDex.My.MyProject.Forms.Form7.SALIR.PerformClick()
                     Calc.Wiki.PerformClick()
                     Assert.Equal("Seleccione un cartucho ", Gui.Avisos.Single())

@@ -33,6 +33,9 @@ Public Class CatalogoTests
                     Assert.Equal({"3,4", "6,8", "-29,4"}, {Calc.Alt50.Text, Calc.Alt100.Text, Calc.Alt300.Text})
                     Assert.Equal({"0", "8", "399"}, {Calc.Adelanto36_0.Text, Calc.Adelanto5_50.Text, Calc.Adelanto36_300.Text})
                     Assert.True(Calc.HScrollBar1.Visible)
+                    ' A row without Vo whose prompt is cancelled sends nothing.
+                    Gui.ClicCabecera(Global.SyveDex.My.MyProject.Forms.Form7.DataGridView1, 20)
+                    Assert.Equal({"308 WIN 150 gr SP", "860"}, {Trim(Calc.Titulo.Text), Calc.Velocidad0.Text})
                 End Sub)
     End Sub
 
@@ -53,6 +56,9 @@ Public Class CatalogoTests
                     Dim Coeficientes As String() = {"0,35", "0,36", "0,38", "0,4", "0,4", "0,405", "0,436", "0,45", "0,45", "0,45", "0,45", "0,48"}
                     Gui.ClicCabecera(Rejilla, -1, 5)
                     Assert.Equal(Coeficientes, Rejilla.Rows.Cast(Of DataGridViewRow)().Take(12).Select(Function(f) CStr(f.Cells(5).Value)))
+                    ' A sorted row keeps its catalogue index, and with it its barrel (none for row 7).
+                    Gui.ClicCabecera(Rejilla, Rejilla.Rows.Cast(Of DataGridViewRow)().First(Function(f) Nombre(f) = "30-06 150 gr SP").Index)
+                    Assert.Equal({"30-06 150 gr SP", "7", ""}, {Trim(Calc.Titulo.Text), Calc.IndiceGrid.Text, Calc.LCañon.Text})
                     Gui.ClicCabecera(Rejilla, -1, 5)
                     Assert.Equal(Coeficientes.Reverse(), Rejilla.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CStr(f.Cells(5).Value)).Where(Function(v) v <> ""))
                 End Sub)
@@ -92,6 +98,12 @@ Public Class CatalogoTests
                     Assert.Equal({"2820", "2701", "1,5", "0,9"}, {Calc.Velocidad0.Text, Calc.Velocidad50.Text, Calc.AltVisor.Text, Calc.Alt50.Text})
                     ' Time of flight over 150 ft at the mean of 2820 and 2701 fps.
                     Assert.Equal("0,054", Calc.Vuelo50.Text)
+                    ' Empty cells of the next cartridge leave no figure of this one.
+                    For Each Celda In {12, 19, 27}
+                        Formas.Form6.DataGridView1.Rows(4).Cells(Celda).Value = ""
+                    Next
+                    Gui.ClicCabecera(Formas.Form6.DataGridView1, 4)
+                    Assert.Equal({"30-06 165 gr SP", "0", "0", ""}, {Trim(Calc.Titulo.Text), Calc.Velocidad300.Text, Calc.Alt300.Text, Calc.Energia300.Text})
 
                     Gui.Elegir(Calc.RadioButtonComerciales)
                     Assert.Equal("VELOCIDAD (m/seg)", Calc.Label9.Text)

@@ -46,6 +46,9 @@ Public Class ConversionTests
                     Assert.Equal({"1,45", "2,91", "5,82"}, {F.MOAS50.Text, F.MOAS100.Text, F.MOAS200.Text})
                     F.MOAS.Text = "4"
                     Assert.Equal({"5,82", "11,64", "23,27"}, {F.MOAS50.Text, F.MOAS100.Text, F.MOAS200.Text})
+                    ' A sign alone is not a number yet.
+                    F.MOAS.Text = "-"
+                    Assert.Equal("5,82", F.MOAS50.Text)
                 End Sub)
     End Sub
 End Class

@@ -43,11 +43,48 @@ Public Class ElevacionTests
                     Gui.Mover(Calc.HScrollBar1, 0)
                     Assert.Equal({"0,3", "3,4", "6,8", "5,9", "0,1", "-11,4", "-29,4", "23,1", "200,6", "200,6"}, Alturas(Calc))
                     Assert.InRange(Rojo(Calc.DibujoTrayectoria, 179), 26 - 3.4 - 2, 26 - 3.4 + 1)
-                    ' 100 is 1 degree: 50·sin 1° = 0,87 is added at 50 m and 300·sin 1° = 5,24 at 300 m.
-                    Gui.Mover(Calc.HScrollBar1, 100)
+                    ' 1 is 0,01 degree: 50 m·sin 0,01° = 0,87 cm is added at 50 m and 5,24 cm at 300 m.
+                    Gui.Mover(Calc.HScrollBar1, 1)
                     Assert.Equal({"0,7", "4,3", "8,5", "8,5", "3,6", "-7,0", "-24,2", "20,5", "220,3", "220,3"}, Alturas(Calc))
                     Assert.InRange(Rojo(Calc.DibujoTrayectoria, 358), 26 - 8.5 - 2, 26 - 8.5 + 1)
                     Assert.True(Calc.TablaVisor.Enabled)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Zeros of records whose heights the bar at 0 keeps as they are: my cartridges in the metric
+    ''' system, a row of the imperial list in the other.
+    ''' </summary>
+    <Fact>
+    Public Sub LosCerosDeUnRegistroSalenDeSusAlturas()
+        Gui.Run(Sub()
+                    Dim Registro = Function(Nombre As String, Alturas As String) Join({"0,308", "7,8", Nombre, "150", "9,7", "0,4", "850", "813", "777", "741", "705", "669", "633", "4", Alturas, "13", "3503", "3204", "2928", "2662", "2409", "2168", "1941", "0,2261"}, vbTab)
+                    IO.File.WriteAllText(Module1.Ruta, Registro("Recta", Join({"5", "1", "-3", "-7", "-11", "-15"}, vbTab)) & ChrW(13) & Registro("Corta", Join({"2", "-1", "-6", "-13", "-22", "-33"}, vbTab)) & ChrW(13))
+                    Dim Calc As Form2 = Gui.Calculadora(BorrarMisBalas:=False)
+                    Gui.Elegir(Calc.RadioButtonMisCartuchos)
+                    Dim Rejilla As DataGridView = Global.SyveDex.My.MyProject.Forms.Form13.DataGridView1
+                    ' 5, 1 and -3 cm lie on one line, which fits no circle: no second zero, not a non-number.
+                    Gui.ClicCabecera(Rejilla, 0)
+                    Gui.Mover(Calc.HScrollBar1, 0)
+                    Assert.Equal("", Calc.SegundoCero.Text)
+                    ' Above the line at 50 m and below it at 100 m: both zeros lie before 100 m.
+                    Gui.ClicCabecera(Rejilla, 1)
+                    Gui.Mover(Calc.HScrollBar1, 0)
+                    Assert.Equal({"23,8", "92,7"}, {Calc.PrimerCero.Text, Calc.SegundoCero.Text})
+
+                    Gui.Elegir(Calc.RadioButtonInglesas)
+                    Dim Lista As DataGridView = Global.SyveDex.My.MyProject.Forms.Form6.DataGridView1
+                    For Celda As Integer = 14 To 19
+                        Lista.Rows(3).Cells(Celda).Value = {"2", "-1", "-6", "-13", "-22", "-33"}(Celda - 14)
+                    Next
+                    Gui.ClicCabecera(Lista, 3)
+                    Gui.Mover(Calc.HScrollBar1, 0)
+                    ' From -1,5 to 2 in the first zero is 50·1,5 / 3,5 yd; from 2 to -1 the second 50 + 50·2 / 3.
+                    Assert.Equal(21.43, CDbl(Calc.PrimerCero.Text), 2)
+                    Assert.Equal(83.33, CDbl(Calc.SegundoCero.Text), 2)
+                    ' 0,01 degree raises 50 yd by 50·sin 0,01°·36 = 0,31 inches.
+                    Gui.Mover(Calc.HScrollBar1, 1)
+                    Assert.Equal("2,3", Calc.Alt50.Text)
                 End Sub)
     End Sub
 

@@ -184,6 +184,17 @@ Public Module Gui
     End Sub
 
     ''' <summary>
+    ''' Presses one key in a box, raising KeyPress as the keyboard does, and tells whether the box's
+    ''' handler took it.
+    ''' </summary>
+    Public Function Tecla(ByVal Caja As TextBox, ByVal Caracter As Char) As Boolean
+        Dim ev As New KeyPressEventArgs(Caracter)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caja, {ev})
+        Application.DoEvents()
+        Return ev.Handled
+    End Function
+
+    ''' <summary>
     ''' Types a text into a box and presses Enter, raising KeyPress as the keyboard does.
     ''' </summary>
     Public Sub Intro(ByVal Caja As TextBox, ByVal Texto As String)

@@ -32,12 +32,18 @@ Public Class ImpresionTests
         Gui.Run(Sub()
                     Dim Calc As Form2 = Gui.Calculadora()
                     Gui.Elegir(Calc.RadioButtonComerciales)
+                    Dim Celda As DataGridViewCell = Global.SyveDex.My.MyProject.Forms.Form7.DataGridView1.Rows(4).Cells(3)
+                    Celda.Value = ""
                     Dim Impresion As String = Texto(Gui.Impreso(Sub() Global.SyveDex.My.MyProject.Forms.Form7.Button1.PerformClick()))
                     Assert.Contains("Fabricante y Cartucho", Impresion)
-                    Assert.Matches("308 WIN 150 gr SP +150 9,7 0,4 860 823", Impresion)
+                    Assert.Matches("308 WIN 165 gr BTSP +165 10,7 0,45 820 789", Impresion)
                     Assert.Contains("9.3x62 286 gr SP", Impresion)
-                    ' A second print is a second job.
-                    Assert.Contains("8x57 JS 196 gr SP", Texto(Gui.Impreso(Sub() Global.SyveDex.My.MyProject.Forms.Form7.Button1.PerformClick())))
+                    ' A second print is a second job. A cell with no value prints as an empty one.
+                    Celda.Value = Nothing
+                    Dim Segunda As String = Texto(Gui.Impreso(Sub() Global.SyveDex.My.MyProject.Forms.Form7.Button1.PerformClick()))
+                    Assert.Contains("8x57 JS 196 gr SP", Segunda)
+                    Dim Fila = Function(Pagina As String) Pagina.Split(ChrW(10)).First(Function(l) l.Contains("308 WIN 150 gr SP"))
+                    Assert.Equal(Fila(Impresion), Fila(Segunda))
                 End Sub)
     End Sub
 

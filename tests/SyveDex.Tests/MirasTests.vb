@@ -24,6 +24,10 @@ Public Class MirasTests
                     Miras.Distancia.Text = "200" : Miras.PuntoMira.Text = "2" : Miras.DistAlzaPunto.Text = "60"
                     Miras.Calculo.PerformClick()
                     Assert.Equal("66,7 cm a 200 metros", Miras.Resultado.Text)
+                    ' Half a millimetre gives half of that.
+                    Miras.PuntoMira.Text = "0.5"
+                    Miras.Calculo.PerformClick()
+                    Assert.Equal("16,7 cm a 200 metros", Miras.Resultado.Text)
                 End Sub)
     End Sub
 End Class

@@ -49,9 +49,11 @@ Public Class UtilidadesTests
                         Gui.Respuestas.Enqueue(Respuesta)
                     Next
                     Dim Cajon As CajonSastre = Global.SyveDex.My.MyProject.Forms.CajonSastre
-                    For Vez As Integer = 1 To 4
+                    ' The fifth time no distance is given: no coefficient is shown.
+                    For Vez As Integer = 1 To 5
                         Cajon.Calc_CB.PerformClick()
                     Next
+                    Assert.Equal(4, Gui.Avisos.Count)
                     Dim Coeficientes = Gui.Avisos.Select(Function(a) CDbl(a.Split("="c)(1))).ToList()
                     Assert.StartsWith("Coeficiente Balistico - Metodo Velocidad Terminal = ", Gui.Avisos(0))
                     ' A bullet that keeps more of its velocity over the same 100 m has the higher BC.
