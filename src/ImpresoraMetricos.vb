@@ -25,40 +25,38 @@ Public Class ImpresoraMetricos
         Dim topMargin As Double = e.MarginBounds.Top
         Dim yPos As Double = 0
         ' Lines that fit between the margins, e.g. 900 / 14 gives about 64.
-        Dim lineCount As Double = 0
+        Dim linesPerPage As Double = 0
         ' Lines already used on this page; starting at 0 puts the headers on the top margin.
-        Dim linesPerPage As Integer = 0
-        Dim count As Integer
+        Dim lineCount As Integer = 0
         Dim tempStr As String = ""
 
         ' Calculamos el número de líneas disponibles en una página
         '*********************************************************
-        lineCount = e.MarginBounds.Height / printFont.GetHeight(e.Graphics)
+        linesPerPage = e.MarginBounds.Height / printFont.GetHeight(e.Graphics)
 
         ' Print Page Header Text
         '*******************************************************
-        For Each headerCell As DataGridViewColumn In Form7.DataGridView1.Columns
+        For Each column As DataGridViewColumn In Form7.DataGridView1.Columns
 
             ' Crear cadena con los nombres de los Encabezados de cada columna de cada fila (Nº Disparo, Medida..)
             ' ----------------------------------------------------------------------------------------------------
-            Dim cell As DataGridViewHeaderCell
-            cell = headerCell.HeaderCell
+            Dim headerCell As DataGridViewHeaderCell
+            headerCell = column.HeaderCell
 
-            tempStr = tempStr & vbTab & cell.Value.ToString
+            tempStr = tempStr & vbTab & headerCell.Value.ToString
         Next
 
         ' Imprimir los Encabezados de cada columna
         ' -----------------------------------------------------------------------------------------
-        yPos = topMargin + (linesPerPage * printFont.GetHeight(e.Graphics))
+        yPos = topMargin + (lineCount * printFont.GetHeight(e.Graphics))
         e.Graphics.DrawString(tempStr, printFont, Brushes.Black, 10, yPos)
 
         ' Deja una línea en blanco tras los Encabezados
-        linesPerPage = linesPerPage + 2
-        count = 0
+        lineCount = lineCount + 2
 
         ' Print each GridRow until there are no more Rows or until you have reached the bottom
         ' ************************************************************************************
-        While linesPerPage < lineCount _
+        While lineCount < linesPerPage _
                  AndAlso i < Form7.DataGridView1.Rows.Count
 
             GridRow = Form7.DataGridView1.Rows(i)
@@ -66,7 +64,6 @@ Public Class ImpresoraMetricos
 
             For Each rowCell As DataGridViewCell In GridRow.Cells
 
-                count = count + 1
                 ' modificar el valor junto al encabezado
                 ' A cell with no value adds its tab alone, so the later values stay under their headers.
                 tempStr = tempStr & vbTab
@@ -78,10 +75,10 @@ Public Class ImpresoraMetricos
 
             ' Calcula la posición de cada GridRow
             ' ------------------------------------------------------
-            yPos = topMargin + (linesPerPage * printFont.GetHeight(e.Graphics))
+            yPos = topMargin + (lineCount * printFont.GetHeight(e.Graphics))
             e.Graphics.DrawString(tempStr, printFont, Brushes.Black, 10, yPos)
 
-            linesPerPage = linesPerPage + 1
+            lineCount = lineCount + 1
 
             ' Advance only after drawing, so no row is repeated or skipped between pages.
             i += 1
