@@ -107,7 +107,7 @@ fin:
         ' Ident.Text is converted to Integer, and non-numeric text jumps to fin.
         Identificacion = Ident.Text
 
-        Dim Valor1gr As Double
+        Dim DSG As Double
 
         MyPath = CurDir()
 
@@ -126,7 +126,7 @@ fin:
             ' sectional density. Example: 150 gr, 0.308 in gives 0.02143 / 0.094864 ≈ 0.226. Empty
             ' or non-numeric text raises an error that jumps to fin. A zero caliber gives Infinity
             ' in Double arithmetic instead of an error.
-            Valor1gr = CDbl(MasaGrains.Text) / (7000 * Calibre.Text ^ 2)
+            DSG = CDbl(MasaGrains.Text) / (7000 * Calibre.Text ^ 2)
 
             ' The 21st field is the index number; only the record that has this form's is replaced.
             linea = Registros(x)
@@ -144,7 +144,7 @@ fin:
                 For Each Caja As TextBox In Velocidades
                     TextLine = TextLine & vbTab & Fix(Gramos.Text * Caja.Text ^ 2 / 2000)
                 Next
-                Registros(x) = TextLine & vbTab & Valor1gr
+                Registros(x) = TextLine & vbTab & DSG
             End If
         Next
         FileOpen(1, Ruta, OpenMode.Output)

@@ -280,7 +280,7 @@ Partial Public Class Form2
         Dim raizpositiva As Double
         Dim raiznegativa As Double
         Dim amayorcero As Double
-        Dim ayorraiz As Double
+        Dim amenorcero As Double
         Dim d As Double
         Dim e As Double
         Dim f As Double
@@ -358,9 +358,9 @@ Partial Public Class Form2
                 ' two heights, the one smaller in size is kept; the other lies on the far arc of
                 ' the circle.
                 amayorcero = (-b + Math.Sqrt((b * b) - (4 * (625 + (25 * a) + c)))) / 2
-                ayorraiz = (-b - Math.Sqrt((b * b) - (4 * (625 + (25 * a) + c)))) / 2
-                If Math.Abs(amayorcero) > Math.Abs(ayorraiz) Then
-                    Alt25.Text = Format(ayorraiz, "###0.0")
+                amenorcero = (-b - Math.Sqrt((b * b) - (4 * (625 + (25 * a) + c)))) / 2
+                If Math.Abs(amayorcero) > Math.Abs(amenorcero) Then
+                    Alt25.Text = Format(amenorcero, "###0.0")
                 Else
                     Alt25.Text = Format(amayorcero, "###0.0")
                 End If

@@ -30,13 +30,13 @@ Public Class Form4
         ' it. Error 91 asks for a cartridge at fin; any other error, such as a diameter cell that
         ' CDbl cannot convert, shows its description there, with an empty browser.
         On Error GoTo fin
-        Dim CLCLTO_Grs As Double
+        Dim DiametroPulgadas As Double
         ' Column 0 of the current row holds the diameter. With no row selected, CurrentRow is
         ' Nothing, and reading Cells raises error 91, which is reported at fin. Form7 here is the
         ' default instance, so the row must be selected in that same instance. When the cell holds
         ' text, CDbl parses it with the current culture's decimal separator. The parsed number
         ' must then equal one of the Case literals below.
-        CLCLTO_Grs = CDbl(Form7.DataGridView1.CurrentRow.Cells.Item(0).Value)
+        DiametroPulgadas = CDbl(Form7.DataGridView1.CurrentRow.Cells.Item(0).Value)
         ' Linea has not been given a value yet at this point, so nothing is split and
         ' Sep_por_tabulador ends up empty.
         Sep_por_tab(Linea)
@@ -51,7 +51,7 @@ Public Class Form4
         ' literal, for example 0.308. A value such as 0.3080001 falls through to Case Else.
         ' Diameters with a single cartridge navigate at once. The rest read the cartridge name
         ' from column 2 and search it.
-        Select Case CLCLTO_Grs
+        Select Case DiametroPulgadas
             ' Each name check in a block like this one runs on its own, with no exit after a
             ' match. Every matching entry calls Navigate again, so the last matching entry in the
             ' list decides which page stays loaded. Reordering entries changes the result for

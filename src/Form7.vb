@@ -183,16 +183,16 @@ Partial Public Class Form7
         My.Forms.Form2.Label51.Visible = False
         My.Forms.Form2.HScrollBar1.Show()
 
-        Dim valeut As String
+        Dim Valor As String
 
-        valeut = DataGridView1.Rows(e.RowIndex).Cells(6).Value
-        If valeut = "" Then
+        Valor = DataGridView1.Rows(e.RowIndex).Cells(6).Value
+        If Valor = "" Then
             TodoLeido = False
             VelIniLeida = False
         Else
             VelIniLeida = True
-            valeut = DataGridView1.Rows(e.RowIndex).Cells(7).Value
-            If valeut = "" Then
+            Valor = DataGridView1.Rows(e.RowIndex).Cells(7).Value
+            If Valor = "" Then
                 TodoLeido = False
             Else
                 TodoLeido = True

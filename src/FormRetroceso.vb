@@ -76,7 +76,7 @@ Public Class FormRetroceso
 
         Dim FactorPolvora As Double = 1.5
         Dim EnergiaPolvora As Double
-        Dim RetrocesoEnMetros As Double
+        Dim RetrocesoEnLibrasPie As Double
         Dim RetrocesoEnPies As Double
         Dim RetrocesoEnJulios As Double
 
@@ -97,13 +97,13 @@ Public Class FormRetroceso
 
             ' y la energía en el retroceso
 
-            RetrocesoEnMetros = (PesoArma * Math.Pow(RetrocesoEnPies, 2)) / 64.4
+            RetrocesoEnLibrasPie = (PesoArma * Math.Pow(RetrocesoEnPies, 2)) / 64.4
             VelocRetro.Text = Format(RetrocesoEnPies, "#0.0")
 
-            Resultado.Text = Format(RetrocesoEnMetros, "#0.0")
+            Resultado.Text = Format(RetrocesoEnLibrasPie, "#0.0")
 
-            ' RetrocesoEnMetros holds ft-lb here, and 1.356 converts it to joules.
-            RetrocesoEnJulios = RetrocesoEnMetros * 1.356
+            ' 1.356 converts ft-lb to joules.
+            RetrocesoEnJulios = RetrocesoEnLibrasPie * 1.356
 
             Resultado2.Text = Format(RetrocesoEnJulios, "#0.0")
 
@@ -125,11 +125,11 @@ Public Class FormRetroceso
             VelocRetro.Text = Format(RetrocesoEnPies / 3.28084, "#0.0")
 
             ' y la energía en el retroceso
-            RetrocesoEnMetros = PesoArma * (Math.Pow(RetrocesoEnPies, 2)) / 64.4
+            RetrocesoEnLibrasPie = PesoArma * (Math.Pow(RetrocesoEnPies, 2)) / 64.4
 
-            Resultado.Text = Format(RetrocesoEnMetros, "#0.0")
+            Resultado.Text = Format(RetrocesoEnLibrasPie, "#0.0")
 
-            RetrocesoEnJulios = RetrocesoEnMetros * 1.356
+            RetrocesoEnJulios = RetrocesoEnLibrasPie * 1.356
             Resultado2.Text = Format(RetrocesoEnJulios, "#0.0")
 
         End If
