@@ -54,7 +54,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub Gramos__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Gramos.KeyPress
+    Private Sub Gramos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Gramos.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             ' The period is swallowed and a comma is typed in its place. The text is later
@@ -82,7 +82,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub Granos__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Granos.KeyPress
+    Private Sub Granos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Granos.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -101,7 +101,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub kilo1__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kilo.KeyPress
+    Private Sub kilo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kilo.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -120,7 +120,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub Libras2__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Libras2.KeyPress
+    Private Sub Libras2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Libras2.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -140,7 +140,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub metros__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles metros.KeyPress
+    Private Sub metros_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles metros.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -162,7 +162,7 @@ Public Class Form5
 
     End Sub
 
-    Private Sub pies2__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles pies2.KeyPress
+    Private Sub pies2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles pies2.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -183,7 +183,7 @@ Public Class Form5
 
     End Sub
 
-    Private Sub yardas2__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles yardas2.KeyPress
+    Private Sub yardas2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles yardas2.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -203,7 +203,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub pulgadas__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles pulgadas.KeyPress
+    Private Sub pulgadas_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles pulgadas.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -225,7 +225,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub julios__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles julios.KeyPress
+    Private Sub julios_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles julios.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -242,7 +242,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub libraspie__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles libraspie.KeyPress
+    Private Sub libraspie_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles libraspie.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -257,7 +257,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub Km__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Km.KeyPress
+    Private Sub Km_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Km.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -276,7 +276,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub ms__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ms.KeyPress
+    Private Sub ms_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ms.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -294,7 +294,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub piesseg__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles piesseg.KeyPress
+    Private Sub piesseg_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles piesseg.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -311,7 +311,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub CELSIUS__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CELSIUS.KeyPress
+    Private Sub CELSIUS_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CELSIUS.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
@@ -329,7 +329,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub FAHRENHEIT__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FAHRENHEIT.KeyPress
+    Private Sub FAHRENHEIT_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FAHRENHEIT.KeyPress
         If e.KeyChar = "."c Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")

@@ -21,7 +21,7 @@ Public Class VISOR
         Label32.Text = "Visor:"
     End Sub
 
-    Private Sub Clickmm__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Clickmm.KeyPress
+    Private Sub Clickmm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Clickmm.KeyPress
         ' If neither option is checked on Form2, key presses here compute nothing. Form2 is read
         ' through its default instance, so the values come from that form as it currently stands.
         If Form2.RadioButtonComerciales.Checked Or Form2.RadioButtonMisCartuchos.Checked Then
@@ -568,7 +568,7 @@ Public Class VISOR
 
     End Sub
 
-    Private Sub MOAS__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MOAS.KeyPress
+    Private Sub MOAS_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MOAS.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Or e.KeyChar = "." Then
             If e.KeyChar = Chr(13) Then
                 e.Handled = True
