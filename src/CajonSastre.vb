@@ -26,7 +26,6 @@ Public Class CajonSastre
         If Form2.RadioButtonComerciales.Checked = True Or Form2.RadioButtonMisCartuchos.Checked = True Then
 
             Dim CB, Crono_D, Vel0, VelC, V2, V1, V1s, V2s, LogV1, LogV2 As Double
-            Crono_D = 0
             ' An empty, cancelled or non-numeric InputBox answer ends the calculation, with no
             ' coefficient shown.
             Dim Respuesta As String = InputBox("Distancia al cronógrafo en metros")
@@ -102,7 +101,6 @@ Public Class CajonSastre
 
         If Form2.RadioButtonInglesas.Checked = True Then
             Dim CB, Crono_D, Vel0, VelC, V2, V1, V1s, V2s, LogV1, LogV2 As Double
-            Crono_D = 0
             Dim Respuesta As String = InputBox("Distance chronographs (yds)")
             If Not IsNumeric(Respuesta) Then Exit Sub
             Crono_D = CType(Respuesta, Double)
@@ -171,7 +169,6 @@ Public Class CajonSastre
     ''' </summary>
     Private Sub CalcularCoefBal()
         Dim CB, crono_D, Vel_0, vel_C, V2, V1, V1s, V2s, LogV1, LogV2 As Double
-        crono_D = 0
         ' 50 m expressed in feet (50 / 0.3048).
         crono_D = 164.04199475065616
         Vel_0 = VelIni
@@ -233,7 +230,6 @@ Public Class CajonSastre
     ''' </summary>
     Private Sub CalcularCoefBalInglesas()
         Dim CB, crono_D, Vel_0, vel_C, V2, V1, V1s, V2s, LogV1, LogV2 As Double
-        crono_D = 0
         ' 50 yd expressed in feet.
         crono_D = 150
         Vel_0 = VelIni

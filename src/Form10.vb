@@ -585,10 +585,10 @@ L0:
                     FileOpen(1, Ruta, OpenMode.Append)
                     ' The record is 29 tab-separated fields ending in a carriage return. Any reader of this
                     ' file depends on this exact field order.
-                    NuevaBala = diametro & Chr(9) & diametromm & Chr(9) & NombreBala & Chr(9) & PesoGrains & Chr(9) & Format(PesoGramos, "###0.0") & Chr(9) & CB & Chr(9) & _
-                    Vini & Chr(9) & Vel50 & Chr(9) & Vel100 & Chr(9) & Vel150 & Chr(9) & Vel200 & Chr(9) & Vel250 & Chr(9) & Vel300 & Chr(9) & AlturaVisor & Chr(9) & Altura50 & Chr(9) & _
-                    Altura100 & Chr(9) & Altura150 & Chr(9) & Altura200 & Chr(9) & Altura250 & Chr(9) & Altura300 & Chr(9) & NumId & Chr(9) & TextBox1.Text & Chr(9) & TextBox2.Text & Chr(9) & TextBox3.Text & Chr(9) & _
-                    TextBox4.Text & Chr(9) & TextBox5.Text & Chr(9) & TextBox6.Text & Chr(9) & TextBox7.Text & Chr(9) & DSG & Chr(13)
+                    NuevaBala = diametro & vbTab & diametromm & vbTab & NombreBala & vbTab & PesoGrains & vbTab & Format(PesoGramos, "###0.0") & vbTab & CB & vbTab & _
+                    Vini & vbTab & Vel50 & vbTab & Vel100 & vbTab & Vel150 & vbTab & Vel200 & vbTab & Vel250 & vbTab & Vel300 & vbTab & AlturaVisor & vbTab & Altura50 & vbTab & _
+                    Altura100 & vbTab & Altura150 & vbTab & Altura200 & vbTab & Altura250 & vbTab & Altura300 & vbTab & NumId & vbTab & TextBox1.Text & vbTab & TextBox2.Text & vbTab & TextBox3.Text & vbTab & _
+                    TextBox4.Text & vbTab & TextBox5.Text & vbTab & TextBox6.Text & vbTab & TextBox7.Text & vbTab & DSG & vbCr
                     ' A record is only written when both diameters are non-zero, which includes the calibres
                     ' that round to 0 mm.
                     If diametro <> 0 And diametromm <> 0 Then
@@ -772,7 +772,7 @@ L0:
         AnguloElevacion = HScrollBar1.Value / 1000  'Ángulo de elevación del Arma.
         Segundos = AnguloElevacion * 3600 'Convertimos el ángulo a segundos
         ' The backslash is integer division, so 0.1° gives 360 seconds and 6 whole minutes.
-        Minutos = Fix(Segundos \ 60)
+        Minutos = Segundos \ 60
         ' Converts degrees to radians; doubling and dividing by 360 is the same as dividing by
         ' 180.
         AnguloElevacion = (AnguloElevacion * 2) * Math.PI / 360 'ángulo de elevación de grados a radianes

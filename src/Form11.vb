@@ -111,9 +111,9 @@ fin:
 
         MyPath = CurDir()
 
-        ' One record of the file at Ruta a row, each ended by Chr(13) as Form10 writes it; the
-        ' piece after the last Chr(13) is empty and is not a row.
-        Dim Registros() As String = Split(IO.File.ReadAllText(Ruta), Chr(13))
+        ' One record of the file at Ruta a row, each ended by vbCr as Form10 writes it; the
+        ' piece after the last vbCr is empty and is not a row.
+        Dim Registros() As String = Split(IO.File.ReadAllText(Ruta), vbCr)
         Primera_Fila = 0
         num_Filas = UBound(Registros)
         NumUltCelda = "AC" & num_Filas
@@ -148,7 +148,7 @@ fin:
             End If
         Next
         FileOpen(1, Ruta, OpenMode.Output)
-        Print(1, Join(Registros, Chr(13)))
+        Print(1, Join(Registros, vbCr))
         FileClose(1)
 fin:
         If Err.Number <> 0 Then

@@ -16,7 +16,7 @@ Public Class Form13
         Next
         DataGridView1.Columns(2).Width = 260
 
-        ' Form10 ends each record with Chr(13), which LineInput takes as the end of a line. With no
+        ' Form10 ends each record with vbCr, which LineInput takes as the end of a line. With no
         ' file yet the list is empty.
         If IO.File.Exists(Ruta) Then
             FileOpen(1, Ruta, OpenMode.Input)

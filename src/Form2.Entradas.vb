@@ -66,7 +66,7 @@ Partial Public Class Form2
             ' Bar value in thousandths of a degree. Example: 250 is 0.25 degrees, or 900 seconds.
             AnguloElevacion = HScrollBar1.Value() / 1000
             segundos = (AnguloElevacion * 3600)
-            Minutos = Fix(CLng(segundos) \ 60)
+            Minutos = CLng(segundos) \ 60
 
             ' Degrees to radians for Math.Sin and Math.Cos.
             AnguloElevacion = AnguloElevacion * 2 * Math.PI / 360
@@ -312,7 +312,7 @@ Partial Public Class Form2
         AnguloElevacion = HScrollBar1.Value / 1000
         segundos = AnguloElevacion * 3600
 
-        Minutos = Fix(segundos \ 60)
+        Minutos = segundos \ 60
         AnguloElevacion = AnguloElevacion * 2 * Math.PI / 360
         SenoAngElev = Math.Sin(AnguloElevacion)
         CosenoAngElev = Math.Cos(AnguloElevacion)

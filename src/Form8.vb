@@ -178,13 +178,13 @@ Public Class Form8
 
         ' Eliminamos los tabuladores que hay al principio de la cadena
 
-        While Len(Cadena) > 0 And Mid(Cadena, 1, 1) = Chr(9)
+        While Len(Cadena) > 0 And Mid(Cadena, 1, 1) = vbTab
             Cadena = Mid(Cadena, 2)
         End While
 
         ' Cogemos una palabra de la cadena
 
-        While (Len(Cadena) > 0 And Mid(Cadena, 1, 1) <> Chr(9))
+        While (Len(Cadena) > 0 And Mid(Cadena, 1, 1) <> vbTab)
             Sep_por_tabulador = Sep_por_tabulador & Mid(Cadena, 1, 1)
             Cadena = Mid(Cadena, 2)
         End While

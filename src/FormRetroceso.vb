@@ -56,7 +56,7 @@ Public Class FormRetroceso
     ''' </summary>
     Private Sub arma_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Arma.KeyPress
 
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             e.Handled = True
         ElseIf e.KeyChar = "."c Then
             'La inversa no funcionaba

@@ -29,7 +29,7 @@ Public Class VISOR
             Label26.Text = "CLICK en sentido"
 
             If e.KeyChar = Convert.ToChar(Keys.Enter) Or e.KeyChar = "." Then
-                If e.KeyChar = Chr(13) Then
+                If e.KeyChar = vbCr Then
                     e.Handled = True
                     ' Clickmm and the Form2 heights are converted from text implicitly, using the
                     ' current culture's number format. Non-numeric text throws
@@ -227,7 +227,7 @@ Public Class VISOR
             Label9.Text = "0 to 200 yd" : Label10.Text = "0 to 250 yd" : Label11.Text = "0 to 300 yd"
 
             If e.KeyChar = Convert.ToChar(Keys.Enter) Or e.KeyChar = "." Then
-                If e.KeyChar = Chr(13) Then
+                If e.KeyChar = vbCr Then
                     e.Handled = True
                     If Not Clickmm.Text = "" Then
                         ' One minute of angle is 29.09 mm at 100 m, and 0.9144 times that at 100 yd.
@@ -570,7 +570,7 @@ Public Class VISOR
 
     Private Sub MOAS_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MOAS.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Or e.KeyChar = "." Then
-            If e.KeyChar = Chr(13) Then
+            If e.KeyChar = vbCr Then
                 e.Handled = True
                 ' MOAS holds the denominator, so 4 gives 1/4 × 29.0888 = 7.27, written back to
                 ' Clickmm with two decimals. A zero, or a box without a number, skips the
