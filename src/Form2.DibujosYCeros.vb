@@ -149,7 +149,7 @@ Partial Public Class Form2
         Dim p5 As Point
         Dim p6 As Point
         Dim p7 As Point
-        Dim Lapz As Pen
+        Dim Lapiz As Pen
         Dim lapizp As Pen
         Dim brush As Brush
         Dim j As Single
@@ -162,7 +162,7 @@ Partial Public Class Form2
         cMyColor = Color.Gainsboro
         bMyBrush.Color = cMyColor
         gMyGraphics.FillRectangle(bMyBrush, 0, 0, ancho, alto)
-        Lapz = New Pen(System.Drawing.Color.Red, 2)
+        Lapiz = New Pen(System.Drawing.Color.Red, 2)
 
         lapizp = New Pen(System.Drawing.Color.Green, 1)
         j = 1062
@@ -251,8 +251,8 @@ Partial Public Class Form2
         puntos = New Point() {p1, p2, p3, p4, p5, p6, p7}
         ' DrawCurve draws a cardinal spline through all seven points, so between points the curve
         ' can bulge past the entered heights.
-        gMyGraphics.DrawCurve(Lapz, puntos)
-        pMyPen.Dispose() : Lapz.Dispose() : lapizp.Dispose()
+        gMyGraphics.DrawCurve(Lapiz, puntos)
+        pMyPen.Dispose() : Lapiz.Dispose() : lapizp.Dispose()
     End Sub
 
 
